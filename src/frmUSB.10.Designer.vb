@@ -1,0 +1,67 @@
+Partial Class frmUSB
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents forwardbobbinjog As System.Windows.Forms.Button
+    Friend WithEvents reversebobbinjog As System.Windows.Forms.Button
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+    Friend WithEvents bobbinjogrev As System.Windows.Forms.TextBox
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents scriptloaded As System.Windows.Forms.Label
+    Friend WithEvents Label189 As System.Windows.Forms.Label
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents BobJogSpeed As System.Windows.Forms.TextBox
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents MotorConfig As System.Windows.Forms.Label
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents ReverseFeeder As System.Windows.Forms.CheckBox
+    Friend WithEvents Reversebobbin As System.Windows.Forms.CheckBox
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents calculatedwiresize As System.Windows.Forms.TextBox
+    Friend WithEvents callab As System.Windows.Forms.Label
+    Friend WithEvents calculatebobbinwidth As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox26 As System.Windows.Forms.GroupBox
+    Friend WithEvents homepic As System.Windows.Forms.PictureBox
+    Friend WithEvents pausepic As System.Windows.Forms.PictureBox
+    Friend WithEvents stoppic As System.Windows.Forms.PictureBox
+    Friend WithEvents startpic As System.Windows.Forms.PictureBox
+    Friend WithEvents RightKeyMap As System.Windows.Forms.ComboBox
+    Friend WithEvents LeftKeyMap As System.Windows.Forms.ComboBox
+    Friend WithEvents ForwardKeyMap As System.Windows.Forms.ComboBox
+    Friend WithEvents ReverseKeyMap As System.Windows.Forms.ComboBox
+    Friend WithEvents HomeKeyMap As System.Windows.Forms.ComboBox
+    Friend WithEvents PauseKeyMap As System.Windows.Forms.ComboBox
+    Friend WithEvents StopKeyMap As System.Windows.Forms.ComboBox
+    Friend WithEvents StartKeyMap As System.Windows.Forms.ComboBox
+    Friend WithEvents rightpic As System.Windows.Forms.PictureBox
+    Friend WithEvents leftpic As System.Windows.Forms.PictureBox
+    Friend WithEvents forwardpic As System.Windows.Forms.PictureBox
+    Friend WithEvents reversepic As System.Windows.Forms.PictureBox
+    Friend WithEvents Label91 As System.Windows.Forms.Label
+    Friend WithEvents presskeytoset As System.Windows.Forms.Label
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents editing As System.Windows.Forms.Label
+    Friend WithEvents editing2 As System.Windows.Forms.Label
+    Friend WithEvents armcontroller As System.Windows.Forms.RadioButton
+    Friend WithEvents piccontroller As System.Windows.Forms.RadioButton
+    Friend WithEvents xddscalcMSB As System.Windows.Forms.TextBox
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents Label95 As System.Windows.Forms.Label
+    Friend WithEvents yddscalcMSB As System.Windows.Forms.TextBox
+    Friend WithEvents YssFreqRAWMSB As System.Windows.Forms.TextBox
+    Friend WithEvents Label94 As System.Windows.Forms.Label
+    Friend WithEvents XssFreqRAWMSB As System.Windows.Forms.TextBox
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents TempLSB As System.Windows.Forms.TextBox
+    Friend WithEvents TempMSB As System.Windows.Forms.TextBox
+    Friend WithEvents tempbinarycalc As System.Windows.Forms.TextBox
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents keepalive As System.Windows.Forms.CheckBox
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+
+End Class
