@@ -109,6 +109,51 @@ Partial Public Class frmUSB
         itisrunning = 0
     End Sub
 
+    Private Sub jumptozero()
+        whattab = 1
+        feedertozero(Fpos, increments)
+    End Sub
+
+    Private Sub ADjumptozero()
+        whattab = 2
+        feedertozero(ADFpos, ADincrements)
+    End Sub
+
+    ''' <summary>
+    ''' Moves the feeder from the position shown back to 0 at the jog speed, toward the home switch
+    ''' when the position is above 0, waits for the move to end and shows 000.0000.
+    ''' </summary>
+    Private Sub feedertozero(ByVal position As Control, ByVal steps As TextBox)
+        homeoption = 0
+        stopit = 0
+        okayish = 0
+        If (Val(position.Text) > 0) Xor (ReverseFeeder.Checked = True) Then
+            bit0value = "1"
+        Else
+            bit0value = "0"
+        End If
+        bit1value = "0"
+        bit2value = "0"
+        bit3value = "0"
+        bit4value = "0"
+        bit5value = "0"
+        bit6value = "0"
+        bit7value = "0"
+        ypulses.Text = "0"
+        xpulses.Text = Format(Math.Abs(Val(position.Text)) / Val(stepmm.Text), "00000")
+        basespeed.Text = Val(Jogs.Text)
+        tempstep = Val(steps.Text)
+        steps.Text = "20"
+        calcit()
+        sendit()
+        basespeed.Text = 10
+        Do Until okayish = 1 Or stopit = 1
+            Application.DoEvents()
+        Loop
+        steps.Text = tempstep
+        position.Text = "000.0000"
+    End Sub
+
     ''' <summary>
     ''' This option and msover cannot both be on. Checking it while msover is on unchecks it again.
     ''' </summary>

@@ -4,6 +4,8 @@ Imports System.ComponentModel
 Partial Public Class frmUSB
     Inherits System.Windows.Forms.Form
 
+    Dim setkeypress
+
     ''' <summary>
     ''' drop2 fills the fields first, and the two calculations then work from the loaded values.
     ''' </summary>
@@ -593,6 +595,17 @@ Partial Public Class frmUSB
         End If
 
 
+    End Sub
+
+    Private Sub enablekeymaps()
+        StartKeyMap.Enabled = True
+        StopKeyMap.Enabled = True
+        PauseKeyMap.Enabled = True
+        HomeKeyMap.Enabled = True
+        ReverseKeyMap.Enabled = True
+        ForwardKeyMap.Enabled = True
+        LeftKeyMap.Enabled = True
+        RightKeyMap.Enabled = True
     End Sub
 
     ''' <summary>

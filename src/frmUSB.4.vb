@@ -217,6 +217,28 @@ Partial Public Class frmUSB
         If whattab = 2 Then ADcalculatedspeed.Text = speedcheck
 
     End Sub
+
+    ''' <summary>
+    ''' Splits a whole number into btByte(0) to btByte(3), low byte first.
+    ''' </summary>
+    Public Sub LongToBytes(ByVal value As Long)
+        btByte(0) = value And &HFF
+        btByte(1) = (value >> 8) And &HFF
+        btByte(2) = (value >> 16) And &HFF
+        btByte(3) = (value >> 24) And &HFF
+    End Sub
+
+    ''' <summary>
+    ''' Lays the turns out along the bobbin width (the pickup height in pickup mode), one wire size
+    ''' a turn: the winds that fit in a layer, the layers the total windings need and the width
+    ''' they cover.
+    ''' </summary>
+    Private Sub calcbobbinwire()
+        calculatedwiresize.Text = Val(Bwire.Text)
+        windsperlayerori.Text = Int(Val(GBBobbinHeight.Text) / Val(Bwire.Text))
+        calctotllayers.Text = Ceiling(Val(GBTotalWinds.Text) / Val(windsperlayerori.Text))
+        calculatebobbinwidth.Text = Format(Val(windsperlayerori.Text) * Val(Bwire.Text), "0.0000")
+    End Sub
     '------------------------------------------------------------------'
 
 #End Region

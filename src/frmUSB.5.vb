@@ -559,5 +559,41 @@ Partial Public Class frmUSB
         End If
     End Sub
 
+    ''' <summary>
+    ''' Holds the move in progress (bit3 with no pulses); the next call resumes it (no bit3, no
+    ''' pulses). The winder does not answer either.
+    ''' </summary>
+    Private Sub pausethething()
+        pausethething2()
+        bit3value = pauseit
+        BufferOut(0) = 0
+        BufferOut(1) = BinToDec(Val(bit7value) & Val(bit6value) & Val(bit5value) & Val(bit4value) & Val(bit3value) & Val(bit2value) & Val(bit1value) & Val(bit0value))
+        Array.Clear(BufferOut, 2, 8)
+        HIDDLLInterface.hidWriteEx(VendorID, ProductID, BufferOut(0))
+        bit3value = "0"
+    End Sub
+
+    ''' <summary>
+    ''' The pause between layers or script lines, where the machine already stands still: the first
+    ''' call holds, the next releases. While held, the feeder and bobbin jogs of the running tab
+    ''' may be used.
+    ''' </summary>
+    Private Sub pausethething2()
+        If pauseit = 1 Then
+            pauseit = 0
+        Else
+            pauseit = 1
+        End If
+        If whattab = 2 Then
+            ADButton24.Enabled = (pauseit = 1)
+            ADButton25.Enabled = (pauseit = 1)
+        Else
+            Button24.Enabled = (pauseit = 1)
+            Button25.Enabled = (pauseit = 1)
+            reversebobbinjog.Enabled = (pauseit = 1)
+            forwardbobbinjog.Enabled = (pauseit = 1)
+        End If
+    End Sub
+
 
 End Class

@@ -5,19 +5,92 @@ Partial Public Class frmUSB
     Const VendorID As Integer = &H1781
     Const ProductID As Integer = &H85B
 
+    ''' <summary>
+    ''' The USB library calls OnPlugged and OnUnplugged when a device comes or goes; only this
+    ''' VendorID and ProductID change the status shown.
+    ''' </summary>
+    Public Sub OnPlugged(ByVal pHandle As Integer)
+        If HIDDLLInterface.hidGetVendorID(pHandle) = VendorID And HIDDLLInterface.hidGetProductID(pHandle) = ProductID Then
+            TextBox40.Text = "Plugged In"
+            TextBox11.Text = "Plugged In"
+        End If
+    End Sub
+
+    Public Sub OnUnplugged(ByVal pHandle As Integer)
+        If HIDDLLInterface.hidGetVendorID(pHandle) = VendorID And HIDDLLInterface.hidGetProductID(pHandle) = ProductID Then
+            TextBox40.Text = "Un-Plugged"
+            TextBox11.Text = "Un-Plugged"
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A report from the winder. Bytes 1-2 hold its code: OK (the command is finished), RV (one
+    ''' more bobbin revolution), LH (the feeder is at its limit switch) or ES (emergency stop).
+    ''' </summary>
+    Public Sub OnRead(ByVal pHandle As Integer)
+        HIDDLLInterface.hidRead(pHandle, BufferIn(0))
+        Dim code As String = Chr(BufferIn(1)) & Chr(BufferIn(2))
+        replyback.Text = code
+        oklabel.Text = code
+        If code = "OK" Then
+            okayish = 1
+            ' A jog waits on okayish alone, so its answer does not end the run it was made in.
+            If jogit <> 1 Then commanddone = 1
+            Limitwarning.Visible = False
+            ADLimitwarning.Visible = False
+            ' The answer to 255 carries the firmware version as text from byte 3.
+            If replytype = 3 Then Label77.Text = System.Text.Encoding.ASCII.GetString(BufferIn, 3, 62).TrimEnd(Chr(0))
+        ElseIf code = "RV" Then
+            elapsed = myStopwatch.Elapsed
+            myStopwatch.Restart()
+            rawrpm.Text = 60 / elapsed.TotalSeconds
+            ' The feeder moves one wire size a turn: down when bit0 is 1, up when it is 0.
+            If whattab = 1 Then
+                GBwindscomplete.Text = Format(Val(GBwindscomplete.Text) + 1, "0000000")
+                counterGB = counterGB + 1
+                If bit0value = 1 Then
+                    Fpos.Text = Format(Val(Fpos.Text) - Val(calculatedwiresize.Text), "000.0000")
+                Else
+                    Fpos.Text = Format(Val(Fpos.Text) + Val(calculatedwiresize.Text), "000.0000")
+                End If
+                GBRPM.Text = Format(Val(rawrpm.Text), "0000")
+            ElseIf whattab = 2 Then
+                ADwindingsscript.Text = Format(Val(ADwindingsscript.Text) + 1, "00000.000")
+                If bit0value = 1 Then
+                    ADFpos.Text = Format(Val(ADFpos.Text) - tempwirecalc, "000.0000")
+                Else
+                    ADFpos.Text = Format(Val(ADFpos.Text) + tempwirecalc, "000.0000")
+                End If
+                ADRPMBOX.Text = Format(Val(rawrpm.Text), "0000")
+            End If
+        ElseIf code = "LH" Then
+            ' Homing waits for LH itself, so the warning is for any other move.
+            If homeoption <> 1 Then
+                Limitwarning.Visible = True
+                ADLimitwarning.Visible = True
+            End If
+        ElseIf code = "ES" Then
+            espanelwords.Visible = True
+            ADespanelwords.Visible = True
+            Reset1.Visible = True
+            Reset2.Visible = True
+            GroupBox13.Enabled = False
+            GroupBox4.Enabled = False
+            ADGroupBox13.Enabled = False
+            ADGroupBox17.Enabled = False
+            stopit = 1
+        End If
+    End Sub
+
     Dim replytype As Object
     Dim regcount As Object
+    Dim regcount1 As Object
+    Dim regcount2 As Object
     Dim stopit As Object
     Dim tempyspeed As Object
     Dim databits As Object
     Dim manualmode As Object
     Dim counterGB As Object
-    Dim bit6value As String
-    Dim bit5value As String
-    Dim bit4value As String
-    Dim bit2value As String
-    Dim bit1value As String
-    Dim bit0value As String
     Dim homeoption As Object
     Dim itisrunning As Object
     Dim whattab As Object
@@ -321,6 +394,7 @@ exitme:
         Button28play.Enabled = False
 
         Button12.Enabled = True
+        Button19.Enabled = True
 
         Button24.Enabled = False
         Button25.Enabled = False
@@ -463,6 +537,135 @@ exitme:
         End If
 
         ' Clears the running flag and resets the RPM display before handing the controls back.
+        itisrunning = 0
+        GBRPM.Text = "0000"
+
+        Button21.BackColor = System.Drawing.Color.LawnGreen
+        Button28play.Enabled = True
+
+        Button12.Enabled = False
+        Button19.Enabled = False
+        Button24.Enabled = True
+        Button25.Enabled = True
+        Button21.Enabled = True
+        GroupBox2.Enabled = True
+        Button4.Enabled = True
+        Button6.Enabled = True
+        GroupBox3.Enabled = True
+        homeit.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' Winds the coil a layer at a time: one command per layer of windsperlayerori turns (the last
+    ''' layer the rest), the wire direction turning at each layer. Every layer ramps up and down
+    ''' when rampeachlayer is ticked, otherwise only the start and the end of the coil do. With
+    ''' pauseatendofeachlayer ticked the run holds after each layer but the last until Button19.
+    ''' </summary>
+    Private Sub windsinglelayers()
+        fullrev = 1
+        counttest.Text = "0"
+        whattab = 1
+        SpeedGB.Text = Int(Val(SpeedGB.Text))
+        manualmode = 0
+        counterGB = 0
+        stopit = 0
+        itisrunning = 1
+        countercalc = 0
+        commanddone = 0
+        replytype = 1
+        Dim windsleft As Object = Int(Val(GBTotalWinds.Text))
+        Dim layerwinds As Object
+        If Val(GBTotalWinds.Text) < 1 Then
+            MsgBox("Total Windings must be 1 or greater")
+            GBTotalWinds.Text = "1"
+            GoTo exitme
+        End If
+
+        If TextBox40.Text = "Un-Plugged" Then
+            MsgBox("The Coil Winder does not seem to be connected to the USB Port")
+            GoTo exitme
+        End If
+
+        Button21.BackColor = System.Drawing.Color.White
+        Button28play.Enabled = False
+        Button12.Enabled = True
+        Button19.Enabled = True
+        Button24.Enabled = False
+        Button25.Enabled = False
+        Button21.Enabled = False
+        GroupBox2.Enabled = False
+        homeit.Enabled = False
+        Button4.Enabled = False
+        Button6.Enabled = False
+        GroupBox3.Enabled = False
+
+        If zerofeederonstart.Checked = True Then
+            Fpos.Text = "000.0000"
+        End If
+        If zerowindingsonstart.Checked = True Then
+            GBwindscomplete.Text = "0000000"
+        End If
+
+        If WireRight.Checked = ReverseFeeder.Checked Then
+            bit0value = "1"
+        Else
+            bit0value = "0"
+        End If
+        If DIRCW.Checked = Reversebobbin.Checked Then
+            bit1value = "0"
+        Else
+            bit1value = "1"
+        End If
+        bit2value = "0"
+        bit3value = "0"
+        bit4value = "0"
+        bit7value = "0"
+        tempwirecalc = Val(calculatedwiresize.Text)
+        basespeed.Text = Val(SpeedGB.Text) * Val(speedmultiplier.Text)
+
+        Do
+            layerwinds = windsleft
+            If Val(windsperlayerori.Text) >= 1 And Val(windsperlayerori.Text) < windsleft Then layerwinds = Int(Val(windsperlayerori.Text))
+            ' The start ramp on the first layer and the finish ramp on the last, or both on every
+            ' layer.
+            bit5value = IIf(rampeachlayer.Checked Or windsleft = Int(Val(GBTotalWinds.Text)), "1", "0")
+            windsleft = windsleft - layerwinds
+            bit6value = IIf(rampeachlayer.Checked Or windsleft = 0, "1", "0")
+            xpulses.Text = tempwirecalc / Val(stepmm.Text) * layerwinds
+            ypulses.Text = layerwinds * Val(stepsrev.Text)
+            countercalc = layerwinds
+            counterGB = 0
+            calcit()
+            sendit()
+            Do
+                System.Windows.Forms.Application.DoEvents()
+                If stopit = 1 Then GoTo exitme
+            Loop Until commanddone = 1
+            ' The next layer goes back the other way.
+            If bit0value = "1" Then
+                bit0value = "0"
+            Else
+                bit0value = "1"
+            End If
+            If windsleft > 0 And pauseatendofeachlayer.Checked = True Then
+                layerpausecheck = 1
+                pausethething2()
+                Do While pauseit = 1
+                    System.Windows.Forms.Application.DoEvents()
+                Loop
+                layerpausecheck = 0
+                If stopit = 1 Then GoTo exitme
+            End If
+        Loop While windsleft > 0
+
+exitme:
+        If stopit = 0 Then
+            If returntozero.Checked = True Then
+                Delay(500)
+                jumptozero()
+            End If
+        End If
+
         itisrunning = 0
         GBRPM.Text = "0000"
 

@@ -20,6 +20,8 @@ Partial Public Class frmUSB
 
     Dim stepup1
     Dim rampmanual
+    Dim jogit
+    Dim hood
 
     Private Sub ADButton18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ADButton18.Click
         If TextBox40.Text = "Un-Plugged" Then
@@ -491,6 +493,28 @@ finish:
         End If
         homeoption = 0
         stopbutton()
+    End Sub
+
+    ''' <summary>
+    ''' Stops the machine: the running routines see stopit, any pause is cleared and the winder
+    ''' gets the stop command (bit7) with no pulses.
+    ''' </summary>
+    Private Sub stopbutton()
+        stopit = 1
+        pauseit = 0
+        xpulses.Text = 0
+        ypulses.Text = 0
+        bit0value = "0"
+        bit1value = "0"
+        bit2value = "0"
+        bit3value = "0"
+        bit4value = "0"
+        bit5value = "0"
+        bit6value = "0"
+        bit7value = "1"
+        calcit()
+        sendit()
+        bit7value = "0"
     End Sub
 
     Private Sub ADButton19_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ADButton19.Click

@@ -446,6 +446,77 @@ Partial Public Class frmUSB
         calculateitnow2()
     End Sub
     ''' <summary>
+    ''' The tab-1 twin of calculateitnow2: works the run out from the bobbin fields, so
+    ''' calculatedspeed shows the speed a run will use.
+    ''' </summary>
+    Private Sub calculateitnow1()
+        whattab = 1
+calcagain:
+        If WireRight.Checked = True Then
+            If ReverseFeeder.Checked = True Then
+                bit0value = "0"
+            Else
+                bit0value = "1"
+            End If
+        Else
+            If ReverseFeeder.Checked = True Then
+                bit0value = "1"
+            Else
+                bit0value = "0"
+            End If
+        End If
+        If DIRCW.Checked = True Then
+            If Reversebobbin.Checked = True Then
+                bit1value = "0"
+            Else
+                bit1value = "1"
+            End If
+        Else
+            If Reversebobbin.Checked = True Then
+                bit1value = "1"
+            Else
+                bit1value = "0"
+            End If
+        End If
+        bit2value = "0"
+        bit3value = "0"
+        bit4value = "0"
+        bit5value = "1"
+        bit6value = "1"
+        bit7value = "0"
+        xpulses.Text = Val(calculatedwiresize.Text) / Val(stepmm.Text)
+        If Val(GBTotalWinds.Text) > 0 Then
+            If xpulses.Text > 0 Then
+                xpulses.Text = xpulses.Text * Val(GBTotalWinds.Text)
+            End If
+            ypulses.Text = Val(GBTotalWinds.Text) * Val(stepsrev.Text)
+        Else
+            ypulses.Text = "0"
+        End If
+        countercalc = Val(GBTotalWinds.Text)
+        basespeed.Text = Val(SpeedGB.Text) * Val(speedmultiplier.Text)
+        calcit()
+        If Val(YssFreqRAW.Text) > 65000 Then
+            increments.Text = Val(increments.Text) + 50
+            GoTo calcagain
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Fills ADComboBox1 with the saved script presets, the subkeys of StandardScriptSettings, and
+    ''' counts them in regcount1. With none it shows "Nothing Saved Yet".
+    ''' </summary>
+    Private Sub enreg2()
+        Dim regKey As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\CyvaLor\CNC 200mm Coil Winder\StandardScriptSettings")
+        regcount1 = 0
+        ADComboBox1.Items.Clear()
+        ADComboBox1.Items.AddRange(regKey.GetSubKeyNames())
+        regKey.Close()
+        regcount1 = ADComboBox1.Items.Count
+        If regcount1 = 0 Then ADComboBox1.Items.Add("Nothing Saved Yet")
+    End Sub
+
+    ''' <summary>
     ''' Builds the winding command for this tab. It sets the feeder direction bit from the wire
     ''' direction and the bobbin bit from the rotation, each flipped by its reverse checkbox.
     ''' </summary>

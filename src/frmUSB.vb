@@ -17,6 +17,11 @@ Partial Public Class frmUSB
         InitializeComponent()
     End Sub
 
+    Private Sub frmUSB_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+        myStopwatch.Start()
+        HIDDLLInterface.ConnectToHID(Me)
+    End Sub
+
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
