@@ -21,6 +21,11 @@ Partial Public Class frmUSB
 #End Region
 
 #Region "Вычислительные процедуры"
+    ' Just Calculate: works out the speeds and frequencies from the pulses and speed shown.
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+        calcit()
+    End Sub
+
     '------------------------------------------------------------------'
     Private Sub calcit()
         'NEED TO CALCULATE FOR X AS MASTER, Y AS SLAVE

@@ -1,0 +1,13 @@
+#!/usr/bin/env bash
+# Builds the program and its tests, then runs the tests under Mono on a virtual X display, with a
+# registry of their own. Ends with the line "N passed, N failed".
+set -eu
+cd "$(dirname "$0")"
+dotnet build DALVOLIX.Tests.vbproj -nologo -v q
+runner=$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net472)/xunit.console.exe
+export MONO_REGISTRY_PATH=$(mktemp -d) MONO_IOMAP=all
+status=0
+xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" bin/Debug/net48/DALVOLIX.Tests.dll -parallel none -noshadow | tee test.log || status=$?
+grep -o "Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*" test.log | awk -F'[:,] *' '{print $2-$6 " passed, " $4+$6 " failed"}'
+rm -f test.log
+exit $status
