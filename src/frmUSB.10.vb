@@ -6,7 +6,7 @@ Partial Public Class frmUSB
 
     Dim okayish
     Dim timmerout
-    Dim limitsenable
+    Dim limitsenable = 1
 
     ''' <summary>
     ''' Appends one script line. Fields are joined by "-", the last (FR) has no trailing dash, and
