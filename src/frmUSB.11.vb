@@ -452,64 +452,71 @@ Partial Public Class frmUSB
         ' same colour.
         Bbackdlg.Color = GroupBox3.BackColor
         If Bbackdlg.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            GroupBox3.BackColor = Bbackdlg.Color
-            GroupBox19.BackColor = Bbackdlg.Color
-            GroupBox13.BackColor = Bbackdlg.Color
-            GroupBox2.BackColor = Bbackdlg.Color
-            GroupBox4.BackColor = Bbackdlg.Color
-            GroupBox28.BackColor = Bbackdlg.Color
-            GroupBox31.BackColor = Bbackdlg.Color
-            GroupBox7.BackColor = Bbackdlg.Color
-            GroupBox6.BackColor = Bbackdlg.Color
-            GroupBox4.BackColor = Bbackdlg.Color
-            GroupBox8.BackColor = Bbackdlg.Color
-            PictureBox5.BackColor = Bbackdlg.Color
-            ADGroupBox17.BackColor = Bbackdlg.Color
-            ADGroupBox13.BackColor = Bbackdlg.Color
-            GroupBox5.BackColor = Bbackdlg.Color
-            GroupBox9.BackColor = Bbackdlg.Color
-            GroupBox1.BackColor = Bbackdlg.Color
-            GroupBox10.BackColor = Bbackdlg.Color
-            GroupBox12.BackColor = Bbackdlg.Color
-            GroupBox15.BackColor = Bbackdlg.Color
-            GroupBox16.BackColor = Bbackdlg.Color
-            GroupBox17.BackColor = Bbackdlg.Color
-            GroupBox14.BackColor = Bbackdlg.Color
-            GroupBox18.BackColor = Bbackdlg.Color
-            GroupBox11.BackColor = Bbackdlg.Color
-            ADGroupBox24.BackColor = Bbackdlg.Color
-            ADGroupBox25.BackColor = Bbackdlg.Color
-            ADGroupBox26.BackColor = Bbackdlg.Color
-            ADGroupBox28.BackColor = Bbackdlg.Color
-            ADGroupBox27.BackColor = Bbackdlg.Color
-            ADGroupBox29.BackColor = Bbackdlg.Color
-            ADGroupBox30.BackColor = Bbackdlg.Color
-            ADGroupBox31.BackColor = Bbackdlg.Color
-            PictureBox6.BackColor = Bbackdlg.Color
-            PictureBox3.BackColor = Bbackdlg.Color
-            PictureBox2.BackColor = Bbackdlg.Color
-            PictureBox7.BackColor = Bbackdlg.Color
-            Label32.BackColor = Bbackdlg.Color
-            Label109.BackColor = Bbackdlg.Color
-            Label44.BackColor = Bbackdlg.Color
-            Label46.BackColor = Bbackdlg.Color
-            replyback.BackColor = Bbackdlg.Color
-            Label119.BackColor = Bbackdlg.Color
-            Label123.BackColor = Bbackdlg.Color
-            Label63.BackColor = Bbackdlg.Color
-            CheckBox1.BackColor = Bbackdlg.Color
-            GroupBox20.BackColor = Bbackdlg.Color
-            GroupBox21.BackColor = Bbackdlg.Color
-            GroupBox22.BackColor = Bbackdlg.Color
-            GroupBox23.BackColor = Bbackdlg.Color
-            GroupBox24.BackColor = Bbackdlg.Color
-            GroupBox25.BackColor = Bbackdlg.Color
+            colourB(Bbackdlg)
             ' The colour is saved as its signed ARGB integer in text form. For example, white is
             ' saved as "-1".
             temp = Bbackdlg.Color.ToArgb.ToString
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\" & "CyvaLor\" & "CNC 200mm Coil Winder", "background", temp)
-            GroupBox26.BackColor = Bbackdlg.Color
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Colours the background of every themed panel, as chosen in changB or saved before.
+    ''' </summary>
+    Private Sub colourB(ByVal Bbackdlg As ColorDialog)
+        GroupBox3.BackColor = Bbackdlg.Color
+        GroupBox19.BackColor = Bbackdlg.Color
+        GroupBox13.BackColor = Bbackdlg.Color
+        GroupBox2.BackColor = Bbackdlg.Color
+        GroupBox4.BackColor = Bbackdlg.Color
+        GroupBox28.BackColor = Bbackdlg.Color
+        GroupBox31.BackColor = Bbackdlg.Color
+        GroupBox7.BackColor = Bbackdlg.Color
+        GroupBox6.BackColor = Bbackdlg.Color
+        GroupBox4.BackColor = Bbackdlg.Color
+        GroupBox8.BackColor = Bbackdlg.Color
+        PictureBox5.BackColor = Bbackdlg.Color
+        ADGroupBox17.BackColor = Bbackdlg.Color
+        ADGroupBox13.BackColor = Bbackdlg.Color
+        GroupBox5.BackColor = Bbackdlg.Color
+        GroupBox9.BackColor = Bbackdlg.Color
+        GroupBox1.BackColor = Bbackdlg.Color
+        GroupBox10.BackColor = Bbackdlg.Color
+        GroupBox12.BackColor = Bbackdlg.Color
+        GroupBox15.BackColor = Bbackdlg.Color
+        GroupBox16.BackColor = Bbackdlg.Color
+        GroupBox17.BackColor = Bbackdlg.Color
+        GroupBox14.BackColor = Bbackdlg.Color
+        GroupBox18.BackColor = Bbackdlg.Color
+        GroupBox11.BackColor = Bbackdlg.Color
+        ADGroupBox24.BackColor = Bbackdlg.Color
+        ADGroupBox25.BackColor = Bbackdlg.Color
+        ADGroupBox26.BackColor = Bbackdlg.Color
+        ADGroupBox28.BackColor = Bbackdlg.Color
+        ADGroupBox27.BackColor = Bbackdlg.Color
+        ADGroupBox29.BackColor = Bbackdlg.Color
+        ADGroupBox30.BackColor = Bbackdlg.Color
+        ADGroupBox31.BackColor = Bbackdlg.Color
+        PictureBox6.BackColor = Bbackdlg.Color
+        PictureBox3.BackColor = Bbackdlg.Color
+        PictureBox2.BackColor = Bbackdlg.Color
+        PictureBox7.BackColor = Bbackdlg.Color
+        Label32.BackColor = Bbackdlg.Color
+        Label109.BackColor = Bbackdlg.Color
+        Label44.BackColor = Bbackdlg.Color
+        Label46.BackColor = Bbackdlg.Color
+        replyback.BackColor = Bbackdlg.Color
+        Label119.BackColor = Bbackdlg.Color
+        Label123.BackColor = Bbackdlg.Color
+        Label63.BackColor = Bbackdlg.Color
+        CheckBox1.BackColor = Bbackdlg.Color
+        GroupBox20.BackColor = Bbackdlg.Color
+        GroupBox21.BackColor = Bbackdlg.Color
+        GroupBox22.BackColor = Bbackdlg.Color
+        GroupBox23.BackColor = Bbackdlg.Color
+        GroupBox24.BackColor = Bbackdlg.Color
+        GroupBox25.BackColor = Bbackdlg.Color
+        GroupBox26.BackColor = Bbackdlg.Color
     End Sub
 
     Private Sub Button30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button30.Click

@@ -19,57 +19,7 @@ Partial Public Class frmUSB
 
         ' Only OK applies and saves. Cancel leaves both the controls and the registry untouched.
         If (minecolor.ShowDialog() = DialogResult.OK) Then
-            GroupBox3.ForeColor = minecolor.Color
-            GroupBox19.ForeColor = minecolor.Color
-            GroupBox13.ForeColor = minecolor.Color
-            GroupBox2.ForeColor = minecolor.Color
-            GroupBox4.ForeColor = minecolor.Color
-            GroupBox28.ForeColor = minecolor.Color
-            GroupBox31.ForeColor = minecolor.Color
-            GroupBox7.ForeColor = minecolor.Color
-            GroupBox6.ForeColor = minecolor.Color
-            GroupBox4.ForeColor = minecolor.Color
-            GroupBox8.ForeColor = minecolor.Color
-            PictureBox5.ForeColor = minecolor.Color
-            ADGroupBox17.ForeColor = minecolor.Color
-            ADGroupBox13.ForeColor = minecolor.Color
-
-            GroupBox5.ForeColor = minecolor.Color
-            GroupBox9.ForeColor = minecolor.Color
-            GroupBox1.ForeColor = minecolor.Color
-            GroupBox10.ForeColor = minecolor.Color
-            GroupBox12.ForeColor = minecolor.Color
-            GroupBox15.ForeColor = minecolor.Color
-            GroupBox16.ForeColor = minecolor.Color
-            GroupBox17.ForeColor = minecolor.Color
-            GroupBox14.ForeColor = minecolor.Color
-            GroupBox18.ForeColor = minecolor.Color
-            GroupBox11.ForeColor = minecolor.Color
-            ADGroupBox24.ForeColor = minecolor.Color
-            ADGroupBox25.ForeColor = minecolor.Color
-            ADGroupBox26.ForeColor = minecolor.Color
-            ADGroupBox28.ForeColor = minecolor.Color
-            ADGroupBox27.ForeColor = minecolor.Color
-            ADGroupBox29.ForeColor = minecolor.Color
-            ADGroupBox30.ForeColor = minecolor.Color
-            ADGroupBox31.ForeColor = minecolor.Color
-            PictureBox6.ForeColor = minecolor.Color
-            PictureBox3.ForeColor = minecolor.Color
-            PictureBox2.ForeColor = minecolor.Color
-            PictureBox7.ForeColor = minecolor.Color
-            Label32.ForeColor = minecolor.Color
-            Label109.ForeColor = minecolor.Color
-            Label44.ForeColor = minecolor.Color
-            Label46.ForeColor = minecolor.Color
-            replyback.ForeColor = minecolor.Color
-            GroupBox20.ForeColor = minecolor.Color
-            GroupBox21.ForeColor = minecolor.Color
-            GroupBox22.ForeColor = minecolor.Color
-            GroupBox23.ForeColor = minecolor.Color
-            GroupBox24.ForeColor = minecolor.Color
-            GroupBox25.ForeColor = minecolor.Color
-            GroupBox26.ForeColor = minecolor.Color
-
+            colourF(minecolor)
 
             ' ToArgb puts alpha in the top byte, so opaque colours are saved as negative numbers.
             ' For example, opaque white is "-1" and opaque red is "-65536". Whatever reads this
@@ -78,6 +28,61 @@ Partial Public Class frmUSB
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder", "foreground", temp)
         End If
     End Sub
+    ''' <summary>
+    ''' Colours the text of every listed group box, picture box and label.
+    ''' </summary>
+    Private Sub colourF(ByVal minecolor As ColorDialog)
+        GroupBox3.ForeColor = minecolor.Color
+        GroupBox19.ForeColor = minecolor.Color
+        GroupBox13.ForeColor = minecolor.Color
+        GroupBox2.ForeColor = minecolor.Color
+        GroupBox4.ForeColor = minecolor.Color
+        GroupBox28.ForeColor = minecolor.Color
+        GroupBox31.ForeColor = minecolor.Color
+        GroupBox7.ForeColor = minecolor.Color
+        GroupBox6.ForeColor = minecolor.Color
+        GroupBox4.ForeColor = minecolor.Color
+        GroupBox8.ForeColor = minecolor.Color
+        PictureBox5.ForeColor = minecolor.Color
+        ADGroupBox17.ForeColor = minecolor.Color
+        ADGroupBox13.ForeColor = minecolor.Color
+        GroupBox5.ForeColor = minecolor.Color
+        GroupBox9.ForeColor = minecolor.Color
+        GroupBox1.ForeColor = minecolor.Color
+        GroupBox10.ForeColor = minecolor.Color
+        GroupBox12.ForeColor = minecolor.Color
+        GroupBox15.ForeColor = minecolor.Color
+        GroupBox16.ForeColor = minecolor.Color
+        GroupBox17.ForeColor = minecolor.Color
+        GroupBox14.ForeColor = minecolor.Color
+        GroupBox18.ForeColor = minecolor.Color
+        GroupBox11.ForeColor = minecolor.Color
+        ADGroupBox24.ForeColor = minecolor.Color
+        ADGroupBox25.ForeColor = minecolor.Color
+        ADGroupBox26.ForeColor = minecolor.Color
+        ADGroupBox28.ForeColor = minecolor.Color
+        ADGroupBox27.ForeColor = minecolor.Color
+        ADGroupBox29.ForeColor = minecolor.Color
+        ADGroupBox30.ForeColor = minecolor.Color
+        ADGroupBox31.ForeColor = minecolor.Color
+        PictureBox6.ForeColor = minecolor.Color
+        PictureBox3.ForeColor = minecolor.Color
+        PictureBox2.ForeColor = minecolor.Color
+        PictureBox7.ForeColor = minecolor.Color
+        Label32.ForeColor = minecolor.Color
+        Label109.ForeColor = minecolor.Color
+        Label44.ForeColor = minecolor.Color
+        Label46.ForeColor = minecolor.Color
+        replyback.ForeColor = minecolor.Color
+        GroupBox20.ForeColor = minecolor.Color
+        GroupBox21.ForeColor = minecolor.Color
+        GroupBox22.ForeColor = minecolor.Color
+        GroupBox23.ForeColor = minecolor.Color
+        GroupBox24.ForeColor = minecolor.Color
+        GroupBox25.ForeColor = minecolor.Color
+        GroupBox26.ForeColor = minecolor.Color
+    End Sub
+
     ''' <summary>
     ''' Sets the background of both tab pages and the Settings page, and saves the colour under
     ''' "border".
@@ -89,14 +94,17 @@ Partial Public Class frmUSB
         minecolor.Color = TabPage1.ForeColor
 
         If (minecolor.ShowDialog() = DialogResult.OK) Then
-            TabPage1.BackColor = minecolor.Color
-            TabPage2.BackColor = minecolor.Color
-            Settings.BackColor = minecolor.Color
+            colourBo(minecolor)
 
             temp = minecolor.Color.ToArgb().ToString()
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder", "border", temp)
 
         End If
+    End Sub
+    Private Sub colourBo(ByVal minecolor As ColorDialog)
+        TabPage1.BackColor = minecolor.Color
+        TabPage2.BackColor = minecolor.Color
+        Settings.BackColor = minecolor.Color
     End Sub
     Private Sub Button31_Click(sender As Object, e As EventArgs) Handles Button31.Click
 

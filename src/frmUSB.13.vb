@@ -112,6 +112,165 @@ Partial Public Class frmUSB
 
     End Sub
 
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+        drop1()
+        calcbobbinwire()
+        calculateitnow1()
+    End Sub
+
+    ''' <summary>
+    ''' Save: asks for a name and keeps the settings under basic\name (Guitar Pickups\name in pickup
+    ''' mode), where drop1 (drop2) reads them back. An empty name saves nothing.
+    ''' </summary>
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+        Dim name As String = InputBox("Enter a name to save these settings under", "Save")
+        If name = "" Then Exit Sub
+        If pickup = 2 Then
+            saveprofile("Guitar Pickups\" & name)
+            enreg3()
+            ComboBox3.SelectedItem = name
+        Else
+            saveprofile("basic\" & name)
+            enreg()
+            ComboBox1.SelectedItem = name
+        End If
+    End Sub
+
+    Private Sub saveprofile(ByVal subkey As String)
+        Dim key As String = "HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\" & subkey
+        My.Computer.Registry.SetValue(key, "notes", notes.Text)
+        My.Computer.Registry.SetValue(key, "WireSize", Bwire.Text)
+        My.Computer.Registry.SetValue(key, "ACWireSize", Bwire.Text)
+        My.Computer.Registry.SetValue(key, "Winds", GBTotalWinds.Text)
+        My.Computer.Registry.SetValue(key, "Bobbinheight", GBBobbinHeight.Text)
+        My.Computer.Registry.SetValue(key, "BobbinWidth", width.Text)
+        My.Computer.Registry.SetValue(key, "BobbinLength", Blength.Text)
+        My.Computer.Registry.SetValue(key, "resistance", Resistance.Text)
+        My.Computer.Registry.SetValue(key, "ramppause", ramppause.Text)
+        My.Computer.Registry.SetValue(key, "steps", increments.Text)
+        My.Computer.Registry.SetValue(key, "BobbinDirection", IIf(DIRCW.Checked, 1, 0))
+        My.Computer.Registry.SetValue(key, "WireDirection", IIf(WireRight.Checked, 1, 0))
+        My.Computer.Registry.SetValue(key, "Speed", SpeedGB.Text)
+        My.Computer.Registry.SetValue(key, "Homing", IIf(UseHoming.Checked, 1, 0))
+        My.Computer.Registry.SetValue(key, "RampEachLayer", IIf(rampeachlayer.Checked, 1, 0))
+        My.Computer.Registry.SetValue(key, "PauseEachLayer", IIf(pauseatendofeachlayer.Checked, 1, 0))
+        My.Computer.Registry.SetValue(key, "HomeOffset", OffsetMM.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Remove: the twin of ADButton11, for the bobbin or pickup list in use.
+    ''' </summary>
+    Private Sub Button11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button11.Click
+        Dim list As ComboBox = ComboBox1
+        Dim subkey As String = "basic"
+        If pickup = 2 Then list = ComboBox3 : subkey = "Guitar Pickups"
+        If list.SelectedItem = "Nothing Saved Yet" Then
+            MsgBox("There are no saved items to remove")
+            Exit Sub
+        End If
+        If MessageBox.Show("Are you sure you want to delete " & list.SelectedItem & " from the list?", "***** Warning *****", MessageBoxButtons.YesNo) = DialogResult.Yes Then
+            Dim regKey As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\CyvaLor\CNC 200mm Coil Winder\" & subkey, True)
+            regKey.DeleteSubKey(list.SelectedItem, True)
+            regKey.Close()
+            If pickup = 2 Then enreg3() Else enreg()
+            list.SelectedIndex = 0
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Populate Default Pickups: saves common pickups with their usual wire, turns, sizes and
+    ''' resistance under Guitar Pickups and lists them.
+    ''' </summary>
+    Private Sub Button33_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button33.Click
+        For Each pickupdefault As String() In {
+                New String() {"Single Coil (Strat)", "0.0633", "8000", "10", "6", "68", "6.0", "42 AWG, 8000 turns, about 6.0k"},
+                New String() {"Tele Bridge", "0.0633", "9000", "9", "8", "72", "7.0", "42 AWG, 9000 turns, about 7.0k"},
+                New String() {"Humbucker Coil", "0.0633", "5000", "9.5", "12.5", "66", "4.2", "42 AWG, 5000 turns a coil, about 4.2k"},
+                New String() {"P90", "0.0633", "10000", "6.5", "12", "66", "8.0", "42 AWG, 10000 turns, about 8.0k"}}
+            Bwire.Text = pickupdefault(1)
+            GBTotalWinds.Text = pickupdefault(2)
+            GBBobbinHeight.Text = pickupdefault(3)
+            width.Text = pickupdefault(4)
+            Blength.Text = pickupdefault(5)
+            Resistance.Text = pickupdefault(6)
+            notes.Text = pickupdefault(7)
+            saveprofile("Guitar Pickups\" & pickupdefault(0))
+        Next
+        enreg3()
+        ComboBox3.SelectedIndex = 0
+    End Sub
+
+    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
+        If homeoption = 1 Then
+            increments.Text = tempstep
+            ADincrements.Text = adtempstep
+        End If
+        homeoption = 0
+        stopbutton()
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+        homeoption = 0
+        If TextBox40.Text = "Un-Plugged" Then
+            MsgBox("The Coil Winder does not seem to be connected to the USB Port")
+        Else
+            itisrunning = 1
+            jumptozero()
+        End If
+
+        itisrunning = 0
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+        Fpos.Text = "000.0000"
+    End Sub
+
+    ''' <summary>
+    ''' Makes the box editable until Enter, then read-only again, as GBBobbinHeight_click does; the
+    ''' notice shows meanwhile.
+    ''' </summary>
+    Private Sub editbox(ByVal box As TextBox, ByVal notice As Control)
+        box.ReadOnly = False
+        editinginrpogress = 1
+        notice.Visible = True
+        Do Until editinginrpogress = 0
+            Application.DoEvents()
+        Loop
+        notice.Visible = False
+        box.ReadOnly = True
+    End Sub
+
+    Private Sub Bwire_click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Bwire.Click, GBTotalWinds.Click, SpeedGB.Click
+        editbox(sender, editing)
+        calcbobbinwire()
+        calculateitnow1()
+    End Sub
+
+    Private Sub increments_click(ByVal sender As Object, ByVal e As System.EventArgs) Handles increments.Click, ramppause.Click, OffsetMM.Click, notes.Click
+        editbox(sender, editing)
+    End Sub
+
+    Private Sub TextBox39_click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox39.Click
+        editbox(TextBox39, editing)
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic", "travelclick", Val(TextBox39.Text))
+    End Sub
+
+    Private Sub GBBobbinHeight_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GBBobbinHeight.TextChanged
+        calcbobbinwire()
+    End Sub
+
+    Private Sub SpeedGB_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpeedGB.TextChanged
+        calculateitnow1()
+    End Sub
+
+    Private Sub windsperlayerori_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles windsperlayerori.TextChanged, XssFreq.TextChanged, bobbinjogrev.TextChanged, notes.TextChanged
+
+    End Sub
+
+    Private Sub rampeachlayer_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rampeachlayer.CheckedChanged, returntozero.CheckedChanged, zerofeederonstart.CheckedChanged, zerowindingsonstart.CheckedChanged, ReverseFeeder.CheckedChanged
+
+    End Sub
+
     Private Sub Button34_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button34.Click
         ' Backs up Bobbin Values and Script settings
 
@@ -427,6 +586,14 @@ Partial Public Class frmUSB
 
     Private Sub limitinstalled_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles limitinstalled.CheckedChanged
 
+    End Sub
+
+    Private Sub piccontroller_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles piccontroller.CheckedChanged
+        If piccontroller.Checked = True Then
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder", "piccontroller", 1)
+        Else
+            My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder", "piccontroller", 0)
+        End If
     End Sub
 
     Private Sub Frmusb_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown

@@ -503,18 +503,36 @@ calcagain:
     End Sub
 
     ''' <summary>
-    ''' Fills ADComboBox1 with the saved script presets, the subkeys of StandardScriptSettings, and
-    ''' counts them in regcount1. With none it shows "Nothing Saved Yet".
+    ''' The saved lists: script presets in ADComboBox1 (regcount1), bobbin profiles in ComboBox1
+    ''' (regcount) and pickup profiles in ComboBox3 (regcount2).
     ''' </summary>
     Private Sub enreg2()
-        Dim regKey As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\CyvaLor\CNC 200mm Coil Winder\StandardScriptSettings")
         regcount1 = 0
-        ADComboBox1.Items.Clear()
-        ADComboBox1.Items.AddRange(regKey.GetSubKeyNames())
-        regKey.Close()
-        regcount1 = ADComboBox1.Items.Count
-        If regcount1 = 0 Then ADComboBox1.Items.Add("Nothing Saved Yet")
+        regcount1 = listsaved(ADComboBox1, "StandardScriptSettings")
     End Sub
+
+    Private Sub enreg()
+        regcount = 0
+        regcount = listsaved(ComboBox1, "basic")
+    End Sub
+
+    Private Sub enreg3()
+        regcount2 = 0
+        regcount2 = listsaved(ComboBox3, "Guitar Pickups")
+    End Sub
+
+    ''' <summary>
+    ''' Lists the subkeys saved under the key and counts them; with none the list shows
+    ''' "Nothing Saved Yet".
+    ''' </summary>
+    Private Function listsaved(ByVal list As ComboBox, ByVal subkey As String) As Integer
+        Dim regKey As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\CyvaLor\CNC 200mm Coil Winder\" & subkey)
+        list.Items.Clear()
+        list.Items.AddRange(regKey.GetSubKeyNames())
+        regKey.Close()
+        If list.Items.Count = 0 Then list.Items.Add("Nothing Saved Yet") : Return 0
+        Return list.Items.Count
+    End Function
 
     ''' <summary>
     ''' Builds the winding command for this tab. It sets the feeder direction bit from the wire
