@@ -90,6 +90,142 @@ Partial Public Class frmUSB
     End Sub
 
 
+    ''' <summary>
+    ''' Adds the standard winding line, the twin of Button7's advanced line, in the same 49 columns
+    ''' that startroutine reads: wire size WS000.0000 and whole turns WI000000.
+    ''' </summary>
+    Private Sub ADButton7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ADButton7.Click
+        ScriptWindow.Text = ScriptWindow.Text & "G1" & "-"
+        If ADstartrampT.Checked = True Then
+            ScriptWindow.Text = ScriptWindow.Text & "SR1" & "-"
+        Else
+            ScriptWindow.Text = ScriptWindow.Text & "SR0" & "-"
+        End If
+        ScriptWindow.Text = ScriptWindow.Text & "WS" & Format(Val(ADwiresize2.Text), "000.0000") & "-"
+        ScriptWindow.Text = ScriptWindow.Text & "WI" & Format(Int(Val(ADWinds2.Text)), "000000") & "-"
+        If ADDIRCW.Checked = True Then
+            ScriptWindow.Text = ScriptWindow.Text & "BD1" & "-"
+        Else
+            ScriptWindow.Text = ScriptWindow.Text & "BD0" & "-"
+        End If
+        If ADWireRight.Checked = True Then
+            ScriptWindow.Text = ScriptWindow.Text & "WD1" & "-"
+        Else
+            ScriptWindow.Text = ScriptWindow.Text & "WD0" & "-"
+        End If
+        If ADPauseCo.Checked = True Then
+            ScriptWindow.Text = ScriptWindow.Text & "PA1" & "-"
+        Else
+            ScriptWindow.Text = ScriptWindow.Text & "PA0" & "-"
+        End If
+        If Val(ADSpeedco.Text) > 1200 Then
+            ADSpeedco.Text = "1200"
+        End If
+        ScriptWindow.Text = ScriptWindow.Text & "SP" & Format(Val(ADSpeedco.Text), "0000") & "-"
+        If ADFinishRampT.Checked = True Then
+            ScriptWindow.Text = ScriptWindow.Text & "FR1"
+        Else
+            ScriptWindow.Text = ScriptWindow.Text & "FR0"
+        End If
+        ScriptWindow.Text = ScriptWindow.Text & vbCrLf
+    End Sub
+
+    Private Sub ADclearwindow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ADclearwindow.Click
+        ScriptWindow.Clear()
+    End Sub
+
+    Private Sub ADSaveScript_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ADSaveScript.Click
+        Dim SaveFD As New SaveFileDialog()
+        SaveFD.Filter = "Script files (*.txt)|*.txt|All files|*.*"
+        If SaveFD.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            System.IO.File.WriteAllText(SaveFD.FileName, ScriptWindow.Text)
+            scriptloaded.Text = System.IO.Path.GetFileName(SaveFD.FileName)
+        End If
+    End Sub
+
+    Private Sub ADLoadScript_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ADLoadScript.Click
+        Dim OpenFD As New OpenFileDialog()
+        OpenFD.Filter = "Script files (*.txt)|*.txt|All files|*.*"
+        If OpenFD.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            ScriptWindow.Text = System.IO.File.ReadAllText(OpenFD.FileName)
+            scriptloaded.Text = System.IO.Path.GetFileName(OpenFD.FileName)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Shows in analyseit what startroutine will do with each line, read by the same columns, and
+    ''' the totals.
+    ''' </summary>
+    Private Sub analyse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles analyse.Click
+        Dim report As String = ""
+        Dim lines As Integer = 0
+        Dim turns As Double = 0
+        Dim travel As Double = 0
+        For Each thing As String In ScriptWindow.Lines
+            If thing = "" Then Continue For
+            lines = lines + 1
+            Dim wire As Double = Val(Mid(thing, 10, 8))
+            Dim A As Double = Val(Mid(thing, 21, 6))
+            If Mid(thing, 2, 1) = "1" Then
+                ' With no turns the line moves the feeder alone, by one wire movement.
+                If A = 0 Then travel = travel + wire Else travel = travel + wire * A
+                turns = turns + A
+                report = report & "Line " & lines & ": " & A & " full turns, wire movement " & wire & " mm a turn"
+            Else
+                travel = travel + wire
+                turns = turns + A / 360
+                report = report & "Line " & lines & ": " & A & " degrees (" & Format(A / 360, "0.000") & " of a turn), wire movement " & wire & " mm"
+            End If
+            report = report & ", bobbin " & IIf(Val(Mid(thing, 30, 1)) = 1, "forward", "reverse") & ", wire " & IIf(Val(Mid(thing, 34, 1)) = 1, "right", "left") & _
+                ", end pause " & IIf(Val(Mid(thing, 38, 1)) = 1, "yes", "no") & ", speed " & Val(Mid(thing, 42, 4)) & " RPM" & _
+                ", start ramp " & IIf(Val(Mid(thing, 6, 1)) = 1, "yes", "no") & ", finish ramp " & IIf(Val(Mid(thing, 49, 1)) = 1, "yes", "no") & vbCrLf
+        Next
+        report = report & vbCrLf & "Total: " & lines & " lines, " & Format(turns, "0.000") & " turns, feeder travel " & Format(travel, "0.0000") & " mm"
+        analyseit.TextBox1.Text = report
+        analyseit.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Save: asks for a name and keeps the preset under StandardScriptSettings\name with every
+    ''' value that ADComboBox1_SelectedIndexChanged reads back. An empty name saves nothing.
+    ''' </summary>
+    Private Sub ADButton9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ADButton9.Click
+        Dim name As String = InputBox("Enter a name to save these settings under", "Save")
+        If name = "" Then Exit Sub
+        Dim key As String = "HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\StandardScriptSettings\" & name
+        My.Computer.Registry.SetValue(key, "ramppause", ADramppause.Text)
+        My.Computer.Registry.SetValue(key, "steps", ADincrements.Text)
+        My.Computer.Registry.SetValue(key, "ADwiresize", ADwiresize2.Text)
+        My.Computer.Registry.SetValue(key, "ADWinds2", ADWinds2.Text)
+        My.Computer.Registry.SetValue(key, "BobbinDirection", IIf(ADDIRCW.Checked, 1, 0))
+        My.Computer.Registry.SetValue(key, "WireDirection", IIf(ADWireRight.Checked, 1, 0))
+        My.Computer.Registry.SetValue(key, "Pauselayer", IIf(ADPauseCo.Checked, 1, 0))
+        My.Computer.Registry.SetValue(key, "startramp", IIf(ADstartrampT.Checked, 1, 0))
+        My.Computer.Registry.SetValue(key, "finishramp", IIf(ADFinishRampT.Checked, 1, 0))
+        My.Computer.Registry.SetValue(key, "ADSpeed", ADSpeedco.Text)
+        My.Computer.Registry.SetValue(key, "ASADwiresize", ASADwiresize2.Text)
+        My.Computer.Registry.SetValue(key, "ASBobbindegree", ASBobbindegree.Text)
+        My.Computer.Registry.SetValue(key, "ASBobbinDirection", IIf(ASADDIRCW.Checked, 1, 0))
+        My.Computer.Registry.SetValue(key, "ASWireDirection", IIf(ASADWireRight.Checked, 1, 0))
+        My.Computer.Registry.SetValue(key, "ASPauselayer", IIf(ASADPauseCo.Checked, 1, 0))
+        My.Computer.Registry.SetValue(key, "ASstartramp", IIf(ASADstartrampT.Checked, 1, 0))
+        My.Computer.Registry.SetValue(key, "ASfinishramp", IIf(ASADFinishRampT.Checked, 1, 0))
+        My.Computer.Registry.SetValue(key, "ASADSpeed", ASADSpeedco.Text)
+        My.Computer.Registry.SetValue(key, "Homing", IIf(ADUseHoming.Checked, 1, 0))
+        My.Computer.Registry.SetValue(key, "HomeOffset", ADOffsetMM.Text)
+        enreg2()
+        ADComboBox1.SelectedItem = name
+    End Sub
+
+    Private Sub ADOffsetMM_click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ADOffsetMM.Click, ADincrements.Click
+        editbox(sender, editing2)
+    End Sub
+
+    Private Sub ASADSpeedco_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ASADSpeedco.TextChanged
+        calculateitnow2()
+    End Sub
+
+
     Private Sub Button14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button14.Click
         ADFpos.Text = "000.0000"
 

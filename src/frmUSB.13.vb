@@ -790,4 +790,33 @@ Partial Public Class frmUSB
 
     End Sub
 
+    ''' <summary>
+    ''' A click on a key's picture picks the slot to set (1 Start to 8 Right, as Frmusb_KeyDown reads
+    ''' it); the pictures and lists wait, disabled, for the key.
+    ''' </summary>
+    Private Sub startpic_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles startpic.Click, stoppic.Click, pausepic.Click, homepic.Click, reversepic.Click, forwardpic.Click, leftpic.Click, rightpic.Click
+        Dim pictures() As Control = {startpic, stoppic, pausepic, homepic, reversepic, forwardpic, leftpic, rightpic}
+        Dim lists() As Control = {StartKeyMap, StopKeyMap, PauseKeyMap, HomeKeyMap, ReverseKeyMap, ForwardKeyMap, LeftKeyMap, RightKeyMap}
+        setkeypress = Array.IndexOf(pictures, sender) + 1
+        For Each waiting As Control In pictures.Concat(lists)
+            waiting.Enabled = False
+        Next
+        presskeytoset.Visible = True
+    End Sub
+
+    ''' <summary>
+    ''' Saves the mapping as StartKeyMap and StopKeyMap do, under pausekeymapping, homekeymapping
+    ''' and so on.
+    ''' </summary>
+    Private Sub PauseKeyMap_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PauseKeyMap.SelectedIndexChanged, HomeKeyMap.SelectedIndexChanged, ReverseKeyMap.SelectedIndexChanged, ForwardKeyMap.SelectedIndexChanged, LeftKeyMap.SelectedIndexChanged, RightKeyMap.SelectedIndexChanged
+        My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder", LCase(Replace(sender.Name, "KeyMap", "")) & "keymapping", sender.SelectedIndex)
+    End Sub
+
+    ''' <summary>Disable Mappings: every key map back to "Not Used".</summary>
+    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
+        For Each list As ComboBox In {StartKeyMap, StopKeyMap, PauseKeyMap, HomeKeyMap, ReverseKeyMap, ForwardKeyMap, LeftKeyMap, RightKeyMap}
+            list.SelectedIndex = 0
+        Next
+    End Sub
+
 End Class

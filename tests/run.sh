@@ -4,6 +4,8 @@
 set -eu
 cd "$(dirname "$0")"
 dotnet build DALVOLIX.Tests.vbproj -nologo -v q
+dotnet build ../stubs/regedit/regedit.vbproj -nologo -v q
+export PATH="$PWD/../stubs/regedit/bin/Debug/net48:$PATH"
 runner=$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net472)/xunit.console.exe
 export MONO_REGISTRY_PATH=$(mktemp -d) MONO_IOMAP=all
 status=0
