@@ -164,7 +164,8 @@ Partial Public Class frmUSB
         Dim list As ComboBox = ComboBox1
         Dim subkey As String = "basic"
         If pickup = 2 Then list = ComboBox3 : subkey = "Guitar Pickups"
-        If list.SelectedItem = "Nothing Saved Yet" Then
+        ' switchthem can leave the list with nothing selected.
+        If list.SelectedItem Is Nothing OrElse list.SelectedItem = "Nothing Saved Yet" Then
             MsgBox("There are no saved items to remove")
             Exit Sub
         End If
@@ -589,6 +590,8 @@ Partial Public Class frmUSB
     End Sub
 
     Private Sub piccontroller_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles piccontroller.CheckedChanged
+        ' The designer's own setting, made before the window exists, is not a choice to keep.
+        If Not IsHandleCreated Then Exit Sub
         If piccontroller.Checked = True Then
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder", "piccontroller", 1)
         Else

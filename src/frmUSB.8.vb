@@ -530,7 +530,7 @@ calcagain:
         list.Items.Clear()
         list.Items.AddRange(regKey.GetSubKeyNames())
         regKey.Close()
-        If list.Items.Count = 0 Then list.Items.Add("Nothing Saved Yet") : Return 0
+        If list.Items.Count = 0 Then list.Items.Add("Nothing Saved Yet") : list.SelectedIndex = 0 : Return 0
         Return list.Items.Count
     End Function
 

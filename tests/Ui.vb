@@ -41,7 +41,8 @@ Public Module Ui
     ''' A new main form on the registry as it stands, created and shown as the start does; the
     ''' keep-alive timer is left out unless a test asks for it.
     ''' </summary>
-    Public Function NewForm() As frmUSB
+    Public Function NewForm(Optional ByVal restart As Boolean = False) As frmUSB
+        If Not restart Then Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree("Software\CyvaLor", False)
         Dim old As frmUSB = DALVOLIX.My.MyProject.Forms.frmUSB
         old.Close()
         old.Dispose()
@@ -99,12 +100,15 @@ Public Module Ui
         Dim all = AllControls(box)
         Dim message = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
         Messages.Add(If(message IsNot Nothing, CStr(message.GetValue(box)), String.Join(" ", all.OfType(Of Label)().Select(Function(l) l.Text))))
-        Dim typed = all.OfType(Of TextBox)().FirstOrDefault()
+        Dim typed As Control = all.OfType(Of TextBox)().FirstOrDefault()
+        If typed Is Nothing Then typed = all.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
         If typed IsNot Nothing Then
             typed.Text = reply
             reply = "OK"
         End If
-        all.OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = reply).PerformClick()
+        Dim accept = all.OfType(Of Button)().FirstOrDefault(Function(b) {reply, "Open", "Save"}.Contains(b.Text.Replace("&", "")))
+        If accept Is Nothing Then Throw New InvalidOperationException("no button " & reply & " in: " & Messages.Last() & " / " & String.Join(",", all.Select(Function(c) c.GetType().Name & ":" & c.Text)))
+        accept.PerformClick()
     End Sub
 
     Private Function AllControls(ByVal parent As Control) As List(Of Control)

@@ -1,7 +1,7 @@
 #!/usr/bin/env bash
 # Builds the program and its tests, then runs the tests under Mono on a virtual X display, with a
 # registry of their own. Ends with the line "N passed, N failed".
-set -eu
+set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build DALVOLIX.Tests.vbproj -nologo -v q
 dotnet build ../stubs/regedit/regedit.vbproj -nologo -v q
