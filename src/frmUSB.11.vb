@@ -532,112 +532,12 @@ Partial Public Class frmUSB
         Dim Bbackdlg As New ColorDialog
         Bbackdlg.Color = Color.White
         temp = Bbackdlg.Color.ToArgb.ToString
-        GroupBox3.BackColor = Bbackdlg.Color
-        GroupBox19.BackColor = Bbackdlg.Color
-        GroupBox13.BackColor = Bbackdlg.Color
-        GroupBox2.BackColor = Bbackdlg.Color
-        GroupBox4.BackColor = Bbackdlg.Color
-        GroupBox28.BackColor = Bbackdlg.Color
-        GroupBox31.BackColor = Bbackdlg.Color
-        GroupBox7.BackColor = Bbackdlg.Color
-        GroupBox6.BackColor = Bbackdlg.Color
-        GroupBox4.BackColor = Bbackdlg.Color
-        GroupBox8.BackColor = Bbackdlg.Color
-        PictureBox5.BackColor = Bbackdlg.Color
-        ADGroupBox17.BackColor = Bbackdlg.Color
-        ADGroupBox13.BackColor = Bbackdlg.Color
-        GroupBox5.BackColor = Bbackdlg.Color
-        GroupBox9.BackColor = Bbackdlg.Color
-        GroupBox1.BackColor = Bbackdlg.Color
-        GroupBox10.BackColor = Bbackdlg.Color
-        GroupBox12.BackColor = Bbackdlg.Color
-        GroupBox15.BackColor = Bbackdlg.Color
-        GroupBox16.BackColor = Bbackdlg.Color
-        GroupBox17.BackColor = Bbackdlg.Color
-        GroupBox14.BackColor = Bbackdlg.Color
-        GroupBox18.BackColor = Bbackdlg.Color
-        GroupBox11.BackColor = Bbackdlg.Color
-        ADGroupBox24.BackColor = Bbackdlg.Color
-        ADGroupBox25.BackColor = Bbackdlg.Color
-        ADGroupBox26.BackColor = Bbackdlg.Color
-        ADGroupBox28.BackColor = Bbackdlg.Color
-        ADGroupBox27.BackColor = Bbackdlg.Color
-        ADGroupBox29.BackColor = Bbackdlg.Color
-        ADGroupBox30.BackColor = Bbackdlg.Color
-        ADGroupBox31.BackColor = Bbackdlg.Color
-        PictureBox6.BackColor = Bbackdlg.Color
-        PictureBox3.BackColor = Bbackdlg.Color
-        PictureBox2.BackColor = Bbackdlg.Color
-        PictureBox7.BackColor = Bbackdlg.Color
-        Label32.BackColor = Bbackdlg.Color
-        Label109.BackColor = Bbackdlg.Color
-        Label44.BackColor = Bbackdlg.Color
-        Label46.BackColor = Bbackdlg.Color
-        replyback.BackColor = Bbackdlg.Color
-        Label119.BackColor = Bbackdlg.Color
-        Label123.BackColor = Bbackdlg.Color
-        Label63.BackColor = Bbackdlg.Color
-        CheckBox1.BackColor = Bbackdlg.Color
-        GroupBox20.BackColor = Bbackdlg.Color
-        GroupBox21.BackColor = Bbackdlg.Color
-        GroupBox22.BackColor = Bbackdlg.Color
-        GroupBox23.BackColor = Bbackdlg.Color
-        GroupBox24.BackColor = Bbackdlg.Color
-        GroupBox25.BackColor = Bbackdlg.Color
-        GroupBox26.BackColor = Bbackdlg.Color
+        colourB(Bbackdlg)
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\" & "CyvaLor\" & "CNC 200mm Coil Winder", "background", temp)
         Bbackdlg.Color = Color.Black
         ' Black saves as "-16777216", the signed ARGB value of opaque black.
         temp = Bbackdlg.Color.ToArgb.ToString
-        GroupBox3.ForeColor = Bbackdlg.Color
-        GroupBox19.ForeColor = Bbackdlg.Color
-        GroupBox13.ForeColor = Bbackdlg.Color
-        GroupBox2.ForeColor = Bbackdlg.Color
-        GroupBox4.ForeColor = Bbackdlg.Color
-        GroupBox28.ForeColor = Bbackdlg.Color
-        GroupBox31.ForeColor = Bbackdlg.Color
-        GroupBox7.ForeColor = Bbackdlg.Color
-        GroupBox6.ForeColor = Bbackdlg.Color
-        GroupBox4.ForeColor = Bbackdlg.Color
-        GroupBox8.ForeColor = Bbackdlg.Color
-        PictureBox5.ForeColor = Bbackdlg.Color
-        ADGroupBox17.ForeColor = Bbackdlg.Color
-        ADGroupBox13.ForeColor = Bbackdlg.Color
-        GroupBox5.ForeColor = Bbackdlg.Color
-        GroupBox9.ForeColor = Bbackdlg.Color
-        GroupBox1.ForeColor = Bbackdlg.Color
-        GroupBox10.ForeColor = Bbackdlg.Color
-        GroupBox12.ForeColor = Bbackdlg.Color
-        GroupBox15.ForeColor = Bbackdlg.Color
-        GroupBox16.ForeColor = Bbackdlg.Color
-        GroupBox17.ForeColor = Bbackdlg.Color
-        GroupBox14.ForeColor = Bbackdlg.Color
-        GroupBox18.ForeColor = Bbackdlg.Color
-        GroupBox11.ForeColor = Bbackdlg.Color
-        ADGroupBox24.ForeColor = Bbackdlg.Color
-        ADGroupBox25.ForeColor = Bbackdlg.Color
-        ADGroupBox26.ForeColor = Bbackdlg.Color
-        ADGroupBox28.ForeColor = Bbackdlg.Color
-        ADGroupBox27.ForeColor = Bbackdlg.Color
-        ADGroupBox29.ForeColor = Bbackdlg.Color
-        ADGroupBox30.ForeColor = Bbackdlg.Color
-        ADGroupBox31.ForeColor = Bbackdlg.Color
-        PictureBox6.ForeColor = Bbackdlg.Color
-        PictureBox3.ForeColor = Bbackdlg.Color
-        PictureBox2.ForeColor = Bbackdlg.Color
-        PictureBox7.ForeColor = Bbackdlg.Color
-        Label32.ForeColor = Bbackdlg.Color
-        Label109.ForeColor = Bbackdlg.Color
-        Label44.ForeColor = Bbackdlg.Color
-        Label46.ForeColor = Bbackdlg.Color
-        replyback.ForeColor = Bbackdlg.Color
-        GroupBox20.ForeColor = Bbackdlg.Color
-        GroupBox21.ForeColor = Bbackdlg.Color
-        GroupBox22.ForeColor = Bbackdlg.Color
-        GroupBox23.ForeColor = Bbackdlg.Color
-        GroupBox24.ForeColor = Bbackdlg.Color
-        GroupBox25.ForeColor = Bbackdlg.Color
-        GroupBox26.ForeColor = Bbackdlg.Color
+        colourF(Bbackdlg)
         temp = Bbackdlg.Color.ToArgb.ToString
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\" & "CyvaLor\" & "CNC 200mm Coil Winder", "foreground", temp)
 
@@ -645,9 +545,7 @@ Partial Public Class frmUSB
         temp = Bbackdlg.Color.ToArgb.ToString
         ' The border colour is applied to the tab pages themselves, not to the group boxes inside
         ' them.
-        TabPage1.BackColor = Bbackdlg.Color
-        TabPage2.BackColor = Bbackdlg.Color
-        Settings.BackColor = Bbackdlg.Color
+        colourBo(Bbackdlg)
         temp = Bbackdlg.Color.ToArgb.ToString
 
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\" & "CyvaLor\" & "CNC 200mm Coil Winder", "border", temp)
