@@ -214,7 +214,7 @@ Partial Public Class frmUSB
         My.Computer.Registry.SetValue(key, "Homing", IIf(ADUseHoming.Checked, 1, 0))
         My.Computer.Registry.SetValue(key, "HomeOffset", ADOffsetMM.Text)
         enreg2()
-        ADComboBox1.SelectedItem = name
+        ADComboBox1.SelectedIndex = ADComboBox1.FindStringExact(name)
     End Sub
 
     Private Sub ADOffsetMM_click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ADOffsetMM.Click, ADincrements.Click

@@ -128,11 +128,11 @@ Partial Public Class frmUSB
         If pickup = 2 Then
             saveprofile("Guitar Pickups\" & name)
             enreg3()
-            ComboBox3.SelectedItem = name
+            ComboBox3.SelectedIndex = ComboBox3.FindStringExact(name)
         Else
             saveprofile("basic\" & name)
             enreg()
-            ComboBox1.SelectedItem = name
+            ComboBox1.SelectedIndex = ComboBox1.FindStringExact(name)
         End If
     End Sub
 

@@ -68,6 +68,7 @@ Partial Public Class frmUSB
         enreg2()
         ADComboBox1.SelectedItem = saved("LastSelected", "\StandardScriptSettings")
         ComboBox3.SelectedItem = saved("LastSelected", "\Guitar Pickups")
+        ComboBox1.SelectedItem = saved("LastSelected", "\basic")
         ' switchthem moves pickup on to 1 (bobbins) or 2 (pickups).
         pickup = 0
         If saved("defaultbobbintype") = 1 Then pickup = 1

@@ -27,16 +27,44 @@ Public Class StartUpTests
     End Sub
 
     <Fact>
-    Public Sub ResetToDefaultColoursComeBack()
+    Public Sub ColoursChosenAndResetToDefaultComeBack()
         Ui.Run(Sub()
                    Dim form = Ui.NewForm()
                    form.TabControl2.SelectedIndex = 2
-                   form.GroupBox3.BackColor = Color.Red
+                   Ui.ChooseColour(Color.FromArgb(10, 20, 30))
+                   form.Button30.PerformClick()
+                   Ui.ChooseColour(Color.FromArgb(40, 50, 60))
+                   form.Button29.PerformClick()
+                   Ui.ChooseColour(Color.FromArgb(70, 80, 90))
+                   form.Button31.PerformClick()
+                   form = Ui.NewForm(restart:=True)
+                   Assert.Equal(Color.FromArgb(10, 20, 30).ToArgb(), form.GroupBox26.BackColor.ToArgb())
+                   Assert.Equal(Color.FromArgb(40, 50, 60).ToArgb(), form.GroupBox3.ForeColor.ToArgb())
+                   Assert.Equal(Color.FromArgb(70, 80, 90).ToArgb(), form.Settings.BackColor.ToArgb())
+                   form.TabControl2.SelectedIndex = 2
                    form.Button3.PerformClick()
                    form = Ui.NewForm(restart:=True)
                    Assert.Equal(Color.White.ToArgb(), form.GroupBox26.BackColor.ToArgb())
                    Assert.Equal(Color.Black.ToArgb(), form.GroupBox3.ForeColor.ToArgb())
                    Assert.Equal(Color.Black.ToArgb(), form.Settings.BackColor.ToArgb())
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ABobbinProfileSavedEarlierIsListedSelectedAndLoaded()
+        Ui.Run(Sub()
+                   Dim form = Ui.NewForm()
+                   form.GBTotalWinds.Text = "1234"
+                   form.Bwire.Text = "0.25"
+                   Ui.Answering(Sub() Ui.Click(form.Button9), "Coil")
+                   form.GBTotalWinds.Text = "50"
+                   Ui.Answering(Sub() Ui.Click(form.Button9), "Other")
+                   form.ComboBox1.SelectedIndex = form.ComboBox1.FindStringExact("Coil")
+                   form = Ui.NewForm(restart:=True)
+                   Assert.Equal(2, form.ComboBox1.Items.Count)
+                   Assert.Equal("coil", LCase(form.ComboBox1.Text))
+                   Assert.Equal("1234", form.GBTotalWinds.Text)
+                   Assert.Equal("0.25", form.calculatedwiresize.Text)
                End Sub)
     End Sub
 

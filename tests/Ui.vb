@@ -136,6 +136,21 @@ Public Module Ui
         Click(box)
     End Sub
 
+    ''' <summary>
+    ''' Answers the next colour dialog as a user does: types its red, green and blue, then OK.
+    ''' </summary>
+    Public Sub ChooseColour(ByVal colour As Color)
+        Later(Sub()
+                  Dim dialog = Application.OpenForms.Cast(Of Form)().First(Function(f) f.Modal)
+                  Dim numbers = dialog.Controls.OfType(Of TextBox)().ToList()
+                  For Each part In {New With {.box = numbers(3), .value = colour.R}, New With {.box = numbers(4), .value = colour.G}, New With {.box = numbers(5), .value = colour.B}}
+                      GetType(Control).GetMethod("OnKeyPress", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(part.box, {New KeyPressEventArgs("0"c)})
+                      part.box.Text = CStr(part.value)
+                  Next
+                  dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = "OK").PerformClick()
+              End Sub, 200)
+    End Sub
+
     ''' <summary>Runs the action once, a little later, while the window thread waits elsewhere.</summary>
     Public Sub Later(ByVal action As Action, Optional ByVal milliseconds As Integer = 50)
         Dim once As New System.Windows.Forms.Timer With {.Interval = milliseconds}

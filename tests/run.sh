@@ -4,12 +4,13 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build DALVOLIX.Tests.vbproj -nologo -v q
-dotnet build ../stubs/regedit/regedit.vbproj -nologo -v q
-export PATH="$PWD/../stubs/regedit/bin/Debug/net48:$PATH"
+# Mono finds a managed program such as the regedit stand-in only in the working folder.
+dotnet build ../stubs/regedit/regedit.vbproj -nologo -v q -o bin/Debug/net48
+cd bin/Debug/net48
 runner=$(ls -d "${NUGET_PACKAGES:-$HOME/.nuget/packages}"/xunit.runner.console/2.9.3/tools/net472)/xunit.console.exe
 export MONO_REGISTRY_PATH=$(mktemp -d) MONO_IOMAP=all
 status=0
-xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" bin/Debug/net48/DALVOLIX.Tests.dll -parallel none -noshadow | tee test.log || status=$?
+xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" DALVOLIX.Tests.dll -parallel none -noshadow | tee test.log || status=$?
 grep -o "Total: [0-9]*, Errors: [0-9]*, Failed: [0-9]*" test.log | awk -F'[:,] *' '{print $2-$6 " passed, " $4+$6 " failed"}'
 rm -f test.log
 exit $status

@@ -1,0 +1,28 @@
+''' <summary>
+''' Bobbin and pickup profiles, saved, listed, loaded and removed through the real form.
+''' </summary>
+Public Class ProfileTests
+
+    <Fact>
+    Public Sub BobbinProfilesAreSavedSelectedAndRemoved()
+        Ui.Run(Sub()
+                   Dim form = Ui.NewForm()
+                   Ui.Answering(Sub() Ui.Click(form.Button11), "OK")
+                   Assert.Equal({"There are no saved items to remove"}, Ui.Messages)
+                   form.GBTotalWinds.Text = "1234"
+                   Ui.Answering(Sub() Ui.Click(form.Button9), "First")
+                   form.GBTotalWinds.Text = "50"
+                   Ui.Answering(Sub() Ui.Click(form.Button9), "Second")
+                   ' Mono's registry keeps key names in lower case.
+                   Assert.Equal({"first", "second"}, form.ComboBox1.Items.Cast(Of String)().Select(Function(n) n.ToLower()))
+                   Assert.Equal("second", LCase(form.ComboBox1.Text))
+                   form.ComboBox1.SelectedIndex = 0
+                   Assert.Equal("1234", form.GBTotalWinds.Text)
+                   Assert.Equal("first", LCase(form.ptype.Text))
+                   Ui.Answering(Sub() Ui.Click(form.Button11), "Yes")
+                   Assert.Equal({"second"}, form.ComboBox1.Items.Cast(Of String)().Select(Function(n) n.ToLower()))
+                   Assert.Equal("50", form.GBTotalWinds.Text)
+               End Sub)
+    End Sub
+
+End Class
