@@ -67,6 +67,31 @@ Public Class CoilWindingTests
     End Sub
 
     <Fact>
+    Public Sub LayerByLayerTheRunWaitsForPauseAfterEachLayer()
+        Ui.Run(Sub()
+                   Dim form = Ui.NewForm()
+                   form.Bwire.Text = "1"
+                   form.GBBobbinHeight.Text = "4"
+                   form.GBTotalWinds.Text = "10"
+                   form.pauseatendofeachlayer.Checked = True
+                   Dim held As New List(Of String)
+                   Dim release As Action = Nothing
+                   release = Sub()
+                                 If Not form.Button24.Enabled Then Ui.Later(release) : Return
+                                 held.Add(form.GBwindscomplete.Text)
+                                 Ui.Pump(200)
+                                 held.Add(form.GBwindscomplete.Text)
+                                 form.Button19.PerformClick()
+                                 If held.Count < 4 Then Ui.Later(release)
+                             End Sub
+                   Ui.Later(release)
+                   form.Button21.PerformClick()
+                   Assert.Equal({"0000004", "0000004", "0000008", "0000008"}, held)
+                   Assert.Equal("0000010", form.GBwindscomplete.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub StopEndsARunAndPauseHoldsItForAJog()
         Ui.Run(Sub()
                    Dim form = Ui.NewForm()

@@ -25,4 +25,30 @@ Public Class ProfileTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub PickupModeSavesLoadsAndPopulatesPickupProfiles()
+        Ui.Run(Sub()
+                   Dim form = Ui.NewForm()
+                   form.Button32.PerformClick()
+                   Assert.True(form.ComboBox3.Visible)
+                   Assert.True(form.Resistance.Visible)
+                   form.Button33.PerformClick()
+                   Assert.Equal(4, form.ComboBox3.Items.Count)
+                   form.GBTotalWinds.Text = "7777"
+                   form.Resistance.Text = "5.5"
+                   Ui.Answering(Sub() Ui.Click(form.Button9), "Mine")
+                   Assert.Equal(5, form.ComboBox3.Items.Count)
+                   Assert.Empty(form.ComboBox1.Items.Cast(Of String)().Where(Function(n) n.ToLower() = "mine"))
+                   form.ComboBox3.SelectedIndex = form.ComboBox3.FindStringExact("P90")
+                   Assert.Equal("10000", form.GBTotalWinds.Text)
+                   Assert.Equal("8.0", form.Resistance.Text)
+                   form.ComboBox3.SelectedIndex = form.ComboBox3.FindStringExact("Mine")
+                   Assert.Equal("7777", form.GBTotalWinds.Text)
+                   Assert.Equal("5.5", form.Resistance.Text)
+                   Assert.Equal("mine", LCase(form.ptype.Text))
+                   form.Button32.PerformClick()
+                   Assert.True(form.ComboBox1.Visible)
+               End Sub)
+    End Sub
+
 End Class
