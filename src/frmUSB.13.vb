@@ -201,15 +201,6 @@ Partial Public Class frmUSB
         ComboBox3.SelectedIndex = 0
     End Sub
 
-    Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button12.Click
-        If homeoption = 1 Then
-            increments.Text = tempstep
-            ADincrements.Text = adtempstep
-        End If
-        homeoption = 0
-        stopbutton()
-    End Sub
-
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         homeoption = 0
         If TextBox40.Text = "Un-Plugged" Then

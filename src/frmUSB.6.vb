@@ -527,7 +527,13 @@ exitme:
         End If
 
 exitme:
+        finishcoilwinding()
+    End Sub
 
+    ''' <summary>
+    ''' The end of a run, finished or stopped: return to zero unless stopped, then the controls back.
+    ''' </summary>
+    Private Sub finishcoilwinding()
         ' Return to zero runs only after a run that was not stopped, and only after Delay(500).
         If stopit = 0 Then
             If returntozero.Checked = True Then
@@ -659,29 +665,7 @@ exitme:
         Loop While windsleft > 0
 
 exitme:
-        If stopit = 0 Then
-            If returntozero.Checked = True Then
-                Delay(500)
-                jumptozero()
-            End If
-        End If
-
-        itisrunning = 0
-        GBRPM.Text = "0000"
-
-        Button21.BackColor = System.Drawing.Color.LawnGreen
-        Button28play.Enabled = True
-
-        Button12.Enabled = False
-        Button19.Enabled = False
-        Button24.Enabled = True
-        Button25.Enabled = True
-        Button21.Enabled = True
-        GroupBox2.Enabled = True
-        Button4.Enabled = True
-        Button6.Enabled = True
-        GroupBox3.Enabled = True
-        homeit.Enabled = True
+        finishcoilwinding()
     End Sub
 
 End Class

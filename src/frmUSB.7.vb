@@ -484,7 +484,7 @@ finish:
         ADRPMBOX.Text = "0000"
     End Sub
 
-    Private Sub ADButton12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ADButton12.Click
+    Private Sub ADButton12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ADButton12.Click, Button12.Click
         ' The increment boxes are restored from tempstep and adtempstep only while homeoption
         ' is 1.
         If homeoption = 1 Then
