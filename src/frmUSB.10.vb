@@ -257,7 +257,8 @@ Partial Public Class frmUSB
 
     ''' <summary>
     ''' Moves the feeder from the position shown back to 0 at the jog speed, toward the home switch
-    ''' when the position is above 0, waits for the move to end and shows 000.0000.
+    ''' when the position is above 0, waits for the move to end and shows 000.0000 unless it was
+    ''' stopped.
     ''' </summary>
     Private Sub feedertozero(ByVal position As Control, ByVal steps As TextBox)
         homeoption = 0
@@ -287,7 +288,7 @@ Partial Public Class frmUSB
             Application.DoEvents()
         Loop
         steps.Text = tempstep
-        position.Text = "000.0000"
+        If stopit = 0 Then position.Text = "000.0000"
     End Sub
 
     ''' <summary>

@@ -579,6 +579,8 @@ Partial Public Class frmUSB
     ''' may be used.
     ''' </summary>
     Private Sub pausethething2()
+        ' A jog at the pause leaves itisrunning at 0; the run goes on, so keep-alive must not start.
+        itisrunning = 1
         If pauseit = 1 Then
             pauseit = 0
         Else

@@ -44,7 +44,8 @@ Partial Public Class frmUSB
             elapsed = myStopwatch.Elapsed
             myStopwatch.Restart()
             rawrpm.Text = 60 / elapsed.TotalSeconds
-            ' The feeder moves one wire size a turn: down when bit0 is 1, up when it is 0.
+            ' The feeder moves one wire size a turn: down when bit0 is 1, up when it is 0. A degree
+            ' line of the script is counted by startroutine when it ends.
             If whattab = 1 Then
                 GBwindscomplete.Text = Format(Val(GBwindscomplete.Text) + 1, "0000000")
                 counterGB = counterGB + 1
@@ -54,7 +55,7 @@ Partial Public Class frmUSB
                     Fpos.Text = Format(Val(Fpos.Text) + Val(calculatedwiresize.Text), "000.0000")
                 End If
                 GBRPM.Text = Format(Val(rawrpm.Text), "0000")
-            ElseIf whattab = 2 Then
+            ElseIf whattab = 2 And fullrev = 1 Then
                 ADwindingsscript.Text = Format(Val(ADwindingsscript.Text) + 1, "00000.000")
                 If bit0value = 1 Then
                     ADFpos.Text = Format(Val(ADFpos.Text) - tempwirecalc, "000.0000")
@@ -612,24 +613,28 @@ exitme:
             GBwindscomplete.Text = "0000000"
         End If
 
+        Dim layerdirection As Object
         If WireRight.Checked = ReverseFeeder.Checked Then
-            bit0value = "1"
+            layerdirection = "1"
         Else
-            bit0value = "0"
+            layerdirection = "0"
         End If
-        If DIRCW.Checked = Reversebobbin.Checked Then
-            bit1value = "0"
-        Else
-            bit1value = "1"
-        End If
-        bit2value = "0"
-        bit3value = "0"
-        bit4value = "0"
-        bit7value = "0"
-        tempwirecalc = Val(calculatedwiresize.Text)
-        basespeed.Text = Val(SpeedGB.Text) * Val(speedmultiplier.Text)
 
         Do
+            ' Set for every layer, because a jog at a layer pause sends its own bits, travel and
+            ' speed through the same fields.
+            bit0value = layerdirection
+            If DIRCW.Checked = Reversebobbin.Checked Then
+                bit1value = "0"
+            Else
+                bit1value = "1"
+            End If
+            bit2value = "0"
+            bit3value = "0"
+            bit4value = "0"
+            bit7value = "0"
+            tempwirecalc = Val(calculatedwiresize.Text)
+            basespeed.Text = Val(SpeedGB.Text) * Val(speedmultiplier.Text)
             layerwinds = windsleft
             If Val(windsperlayerori.Text) >= 1 And Val(windsperlayerori.Text) < windsleft Then layerwinds = Int(Val(windsperlayerori.Text))
             ' The start ramp on the first layer and the finish ramp on the last, or both on every
@@ -648,10 +653,10 @@ exitme:
                 If stopit = 1 Then GoTo exitme
             Loop Until commanddone = 1
             ' The next layer goes back the other way.
-            If bit0value = "1" Then
-                bit0value = "0"
+            If layerdirection = "1" Then
+                layerdirection = "0"
             Else
-                bit0value = "1"
+                layerdirection = "1"
             End If
             If windsleft > 0 And pauseatendofeachlayer.Checked = True Then
                 layerpausecheck = 1

@@ -42,6 +42,15 @@ Public Class CoilWindingTests
                    Assert.Equal("000.0000", form.Fpos.Text)
                    Assert.Equal(before, HIDDLLInterface.FeederPosition)
                    Assert.True(form.Button21.Enabled)
+                   ' A stop during the return to zero leaves the position shown where it was.
+                   Dim stopper As Action = Nothing
+                   stopper = Sub()
+                                 If HIDDLLInterface.FeederPosition < before + 10 / Val(form.stepmm.Text) And form.GBwindscomplete.Text = "0000020" Then form.Button12.PerformClick() Else Ui.Later(stopper, 10)
+                             End Sub
+                   Ui.Later(stopper)
+                   form.Button21.PerformClick()
+                   Assert.Equal("010.0000", form.Fpos.Text)
+                   Assert.NotEqual(before, HIDDLLInterface.FeederPosition)
                End Sub)
     End Sub
 
@@ -70,23 +79,35 @@ Public Class CoilWindingTests
     Public Sub LayerByLayerTheRunWaitsForPauseAfterEachLayer()
         Ui.Run(Sub()
                    Dim form = Ui.NewForm()
-                   form.Bwire.Text = "1"
-                   form.GBBobbinHeight.Text = "4"
+                   form.Bwire.Text = "0.5"
+                   form.GBBobbinHeight.Text = "2"
                    form.GBTotalWinds.Text = "10"
+                   form.TextBox39.Text = "2"
+                   form.bobbinjogrev.Text = "1"
                    form.pauseatendofeachlayer.Checked = True
                    Dim held As New List(Of String)
+                   Dim sent As New List(Of String)
                    Dim release As Action = Nothing
                    release = Sub()
                                  If Not form.Button24.Enabled Then Ui.Later(release) : Return
                                  held.Add(form.GBwindscomplete.Text)
                                  Ui.Pump(200)
                                  held.Add(form.GBwindscomplete.Text)
+                                 ' A jog at each pause; the layers after it go out as without it.
+                                 If held.Count = 2 Then
+                                     form.Button25.PerformClick()
+                                 Else
+                                     sent.Add(form.TextBox1.Text & " " & form.xpulses.Text)
+                                     form.forwardbobbinjog.PerformClick()
+                                 End If
                                  form.Button19.PerformClick()
                                  If held.Count < 4 Then Ui.Later(release)
                              End Sub
                    Ui.Later(release)
                    form.Button21.PerformClick()
+                   sent.Add(form.TextBox1.Text & " " & form.xpulses.Text)
                    Assert.Equal({"0000004", "0000004", "0000008", "0000008"}, held)
+                   Assert.Equal({"3 800", "66 400"}, sent)
                    Assert.Equal("0000010", form.GBwindscomplete.Text)
                End Sub)
     End Sub
@@ -97,6 +118,8 @@ Public Class CoilWindingTests
                    Dim form = Ui.NewForm()
                    form.GBTotalWinds.Text = "200"
                    form.TextBox39.Text = "1"
+                   form.keepalive.Checked = True
+                   form.Timer1.Interval = 200
                    Dim held As String = ""
                    Ui.Later(Sub()
                                 form.Button19.PerformClick()
@@ -110,6 +133,7 @@ Public Class CoilWindingTests
                    Dim parts = held.Split(" "c)
                    Assert.Equal(parts(0), parts(1))
                    Assert.Equal("0000200", form.GBwindscomplete.Text)
+                   form.keepalive.Checked = False
                    Ui.Later(Sub() form.Button12.PerformClick(), 300)
                    form.Button21.PerformClick()
                    Assert.True(Val(form.GBwindscomplete.Text) < 200)

@@ -97,6 +97,9 @@ Public Class ScriptTests
                    Assert.Equal({"Please load script or add command first"}, Ui.Messages)
                    AddStandardLine(form, "10", "0.5", True)
                    AddStandardLine(form, "6", "0.5", False)
+                   form.ASBobbindegree.Text = "360"
+                   form.ASADwiresize2.Text = "0.5"
+                   form.Button7.PerformClick()
                    form.ADreturntozero.Checked = True
                    Dim start = HIDDLLInterface.FeederPosition
                    Dim held As String = ""
@@ -110,8 +113,8 @@ Public Class ScriptTests
                    Ui.Later(release)
                    form.ADButton18.PerformClick()
                    Assert.Equal("000001 00010.000 005.0000", held)
-                   Assert.Equal("000002", form.ADLabel8.Text)
-                   Assert.Equal("00016.000", form.ADwindingsscript.Text)
+                   Assert.Equal("000003", form.ADLabel8.Text)
+                   Assert.Equal("00017.000", form.ADwindingsscript.Text)
                    Assert.Equal("000.0000", form.ADFpos.Text)
                    Assert.Equal(start, HIDDLLInterface.FeederPosition)
                    form.ADclearwindow.PerformClick()
