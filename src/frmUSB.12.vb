@@ -91,7 +91,7 @@ Partial Public Class frmUSB
         Dim minecolor As ColorDialog = New ColorDialog()
         minecolor.AllowFullOpen = True
         minecolor.ShowHelp = True
-        minecolor.Color = TabPage1.ForeColor
+        minecolor.Color = TabPage1.BackColor
 
         If (minecolor.ShowDialog() = DialogResult.OK) Then
             colourBo(minecolor)

@@ -34,7 +34,7 @@ Partial Public Class frmUSB
                 Bwire.Text = tempreg
 
                 tempreg = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "ACWireSize", Nothing))
-                Bwire.Text = tempreg
+                calculatedwiresize.Text = tempreg
 
                 tempreg = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "Winds", Nothing))
                 GBTotalWinds.Text = tempreg

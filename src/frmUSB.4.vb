@@ -58,8 +58,8 @@ Partial Public Class frmUSB
             'ADDED 31 mar 06
             If decipoint = "" Then GoTo 20
             ' Only a fraction above one half rounds up, so 12.7 becomes 13 but 12.5 and 12.50 stay
-            ' 12. holdit is text here but is added to as a number.
-            If Val("0." & decipoint) > 0.5 Then holdit = holdit + 1
+            ' 12, and .7 becomes 1.
+            If Val("0." & decipoint) > 0.5 Then holdit = Val(holdit) + 1
 20:
             ' Val drops anything in holdit that is not a number.
             xpulses.Text = Val(holdit)
@@ -90,7 +90,7 @@ Partial Public Class frmUSB
             Next pulsecount
             'ADDED 31 mar 06
             If decipoint = "" Then GoTo 40
-            If Val("0." & decipoint) > 0.5 Then holdit = holdit + 1
+            If Val("0." & decipoint) > 0.5 Then holdit = Val(holdit) + 1
 40:
             ypulses.Text = Val(holdit)
         Else

@@ -371,21 +371,18 @@ Partial Public Class frmUSB
             calcit()
             sendit()
             basespeed.Text = 10
-            If pauseit = 0 Then
-                If CheckBox3.Checked = True Then
-                    ' Fpos is advanced as soon as the packet is written, before the reply loop.
-                    ' This happens only when not paused and CheckBox3 is ticked.
-                    Fpos.Text = Format(Val(Fpos.Text) + Val(TextBox39.Text), "000.0000")
-                End If
-            Else
-                bit0value = tempbitvalue
-            End If
+            If pauseit <> 0 Then bit0value = tempbitvalue
             ' The loop keeps the form responsive and ends when okayish or stopit becomes 1. Both
             ' are set to 0 at the start of the handler.
             Do
                 If okayish = 1 Then Exit Do
                 Application.DoEvents()
             Loop Until stopit = 1
+            ' Fpos is advanced only once okayish confirms the move, when not paused and CheckBox3
+            ' is ticked.
+            If okayish = 1 And pauseit = 0 And CheckBox3.Checked = True Then
+                Fpos.Text = Format(Val(Fpos.Text) + Val(TextBox39.Text), "000.0000")
+            End If
         End If
         If pauseit = 1 Then
             Button19.Enabled = True

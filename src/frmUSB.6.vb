@@ -116,10 +116,8 @@ Partial Public Class frmUSB
                 notes.Text = mymodel1
                 mymodel1 = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "WireSize", Nothing)
                 Bwire.Text = mymodel1
-                ' Bwire ends up holding ACWireSize, because this read replaces the WireSize value
-                ' written just above.
                 mymodel1 = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "ACWireSize", Nothing)
-                Bwire.Text = mymodel1
+                calculatedwiresize.Text = mymodel1
                 mymodel1 = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "Winds", Nothing)
                 GBTotalWinds.Text = mymodel1
                 mymodel1 = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "Bobbinheight", Nothing)
@@ -372,11 +370,13 @@ exitme:
         If Val(GBTotalWinds.Text) < 1 Then
             MsgBox("Total Windings must be 1 or greater")
             GBTotalWinds.Text = "1"
+            stopit = 1
             GoTo exitme
         End If
 
         If TextBox40.Text = "Un-Plugged" Then
             MsgBox("The Coil Winder does not seem to be connected to the USB Port")
+            stopit = 1
             GoTo exitme
         End If
 
@@ -532,7 +532,8 @@ exitme:
     End Sub
 
     ''' <summary>
-    ''' The end of a run, finished or stopped: return to zero unless stopped, then the controls back.
+    ''' The end of a run, finished, stopped or refused (a refusal sets stopit too): return to zero
+    ''' unless stopped, then the controls back.
     ''' </summary>
     Private Sub finishcoilwinding()
         ' Return to zero runs only after a run that was not stopped, and only after Delay(500).
@@ -585,11 +586,13 @@ exitme:
         If Val(GBTotalWinds.Text) < 1 Then
             MsgBox("Total Windings must be 1 or greater")
             GBTotalWinds.Text = "1"
+            stopit = 1
             GoTo exitme
         End If
 
         If TextBox40.Text = "Un-Plugged" Then
             MsgBox("The Coil Winder does not seem to be connected to the USB Port")
+            stopit = 1
             GoTo exitme
         End If
 

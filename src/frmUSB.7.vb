@@ -102,6 +102,8 @@ Partial Public Class frmUSB
         End If
         startroutine()
 jump1:
+        ADButton25.Enabled = True
+        ADButton24.Enabled = True
         ADreturntozero.Enabled = True
         ADzerofeederonstart.Enabled = True
         ADzerowindingsonstart.Enabled = True
@@ -196,7 +198,7 @@ jump1:
             thing = ScriptWindow.Lines(ctre)
 
             ScriptWindow.HideSelection = False
-            ScriptWindow.SelectedText = Mid(ScriptWindow.SelectedText, 1, 49)
+            ScriptWindow.SelectionLength = Len(Mid(ScriptWindow.SelectedText, 1, 49))
             ' linecount advances once per pass, including empty lines, so it stays equal to
             ' ctre and the highlight follows the line being run.
             ScriptWindow.Select(ScriptWindow.GetFirstCharIndexFromLine(linecount), 49) '49 is size of layer/line

@@ -31,6 +31,7 @@ Partial Public Class frmUSB
         ' nexttstep2, and those are harmless here.
         if TextBox40.Text = "Un-Plugged" then 
             MsgBox("The Coil Winder does not seem to be connected to the USB Port")
+            itisrunning = 0
             Goto nexttstep2
         end if
         ADButton25.enabled =False
@@ -249,11 +250,7 @@ Partial Public Class frmUSB
         calcit()
         sendit()
         basespeed.text = 10
-        if pauseit = 0 then
-            ' The position is updated as soon as the command is sent, before the move completes. A
-            ' stop during the move leaves it already advanced.
-            ADFpos.Text = format(val(ADFpos.Text) + val(ADTextBox39.Text),"000.000")
-        Else
+        if pauseit <> 0 then
             ' A jog during a pause sends its own direction bit. The run's bit is put back straight
             ' after sending, so resuming keeps the winding direction.
             bit0value = ftemp
@@ -273,6 +270,8 @@ Partial Public Class frmUSB
             ADButton12.Enabled = TRUE
             itisrunning = 1
         ELSE
+            ' The position changes only once the move is confirmed, so a stop leaves it as it was.
+            if okayish = 1 then ADFpos.Text = format(val(ADFpos.Text) + val(ADTextBox39.Text),"000.000")
             itisrunning = 0
             ADreturntozero.enabled =True
             ADzerofeederonstart.enabled =True

@@ -162,6 +162,12 @@ Public Class CoilWindingTests
                    form.CheckBox3.Checked = False
                    form.forwardbobbinjog.PerformClick()
                    Assert.Equal("0000003", form.GBwindscomplete.Text)
+                   ' A jog stopped on its way leaves the position shown where it was.
+                   form.CheckBox3.Checked = True
+                   form.TextBox39.Text = "50"
+                   Ui.StopOnTheWay(form.Button12)
+                   form.Button25.PerformClick()
+                   Assert.Equal("002.0000", form.Fpos.Text)
                End Sub)
     End Sub
 

@@ -3,6 +3,8 @@
 ''' </summary>
 Public Class ProfileTests
 
+    Private Const Key As String = "HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\"
+
     <Fact>
     Public Sub BobbinProfilesAreSavedSelectedAndRemoved()
         Ui.Run(Sub()
@@ -10,7 +12,10 @@ Public Class ProfileTests
                    Ui.Answering(Sub() Ui.Click(form.Button11), "OK")
                    Assert.Equal({"There are no saved items to remove"}, Ui.Messages)
                    form.GBTotalWinds.Text = "1234"
+                   form.Bwire.Text = "0.3"
                    Ui.Answering(Sub() Ui.Click(form.Button9), "First")
+                   ' The calculated size kept beside the wire size does not replace it.
+                   Microsoft.Win32.Registry.SetValue(Key & "basic\First", "ACWireSize", "0.9")
                    form.GBTotalWinds.Text = "50"
                    Ui.Answering(Sub() Ui.Click(form.Button9), "Second")
                    ' Mono's registry keeps key names in lower case.
@@ -18,6 +23,7 @@ Public Class ProfileTests
                    Assert.Equal("second", LCase(form.ComboBox1.Text))
                    form.ComboBox1.SelectedIndex = 0
                    Assert.Equal("1234", form.GBTotalWinds.Text)
+                   Assert.Equal("0.3", form.Bwire.Text)
                    Assert.Equal("first", LCase(form.ptype.Text))
                    Ui.Answering(Sub() Ui.Click(form.Button11), "Yes")
                    Assert.Equal({"second"}, form.ComboBox1.Items.Cast(Of String)().Select(Function(n) n.ToLower()))
@@ -37,6 +43,7 @@ Public Class ProfileTests
                    form.GBTotalWinds.Text = "7777"
                    form.Resistance.Text = "5.5"
                    Ui.Answering(Sub() Ui.Click(form.Button9), "Mine")
+                   Microsoft.Win32.Registry.SetValue(Key & "Guitar Pickups\Mine", "ACWireSize", "0.9")
                    Assert.Equal(5, form.ComboBox3.Items.Count)
                    Assert.Empty(form.ComboBox1.Items.Cast(Of String)().Where(Function(n) n.ToLower() = "mine"))
                    form.ComboBox3.SelectedIndex = form.ComboBox3.FindStringExact("P90")
@@ -45,6 +52,7 @@ Public Class ProfileTests
                    form.ComboBox3.SelectedIndex = form.ComboBox3.FindStringExact("Mine")
                    Assert.Equal("7777", form.GBTotalWinds.Text)
                    Assert.Equal("5.5", form.Resistance.Text)
+                   Assert.Equal("0.0633", form.Bwire.Text)
                    Assert.Equal("mine", LCase(form.ptype.Text))
                    form.Button32.PerformClick()
                    Assert.True(form.ComboBox1.Visible)

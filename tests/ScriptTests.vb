@@ -111,6 +111,8 @@ Public Class ScriptTests
                                  form.ADButton19.PerformClick()
                              End Sub
                    Ui.Later(release)
+                   ' Lines selected at the start are run, not cut.
+                   form.ScriptWindow.SelectAll()
                    form.ADButton18.PerformClick()
                    Assert.Equal("000001 00010.000 005.0000", held)
                    Assert.Equal("000003", form.ADLabel8.Text)
@@ -175,6 +177,10 @@ Public Class ScriptTests
                    Assert.Equal(home, HIDDLLInterface.FeederPosition)
                    form.ADButton25.PerformClick()
                    form.Button14.PerformClick()
+                   Assert.Equal("000.0000", form.ADFpos.Text)
+                   form.ADTextBox39.Text = "50"
+                   Ui.StopOnTheWay(form.ADButton12)
+                   form.ADButton25.PerformClick()
                    Assert.Equal("000.0000", form.ADFpos.Text)
                End Sub)
     End Sub

@@ -161,6 +161,16 @@ Public Module Ui
         once.Start()
     End Sub
 
+    ''' <summary>Presses the stop button once the feeder has started to move.</summary>
+    Public Sub StopOnTheWay(ByVal stopButton As Button)
+        Dim start = HIDDLLInterface.FeederPosition
+        Dim stopper As Action = Nothing
+        stopper = Sub()
+                      If HIDDLLInterface.FeederPosition <> start Then stopButton.PerformClick() Else Later(stopper, 10)
+                  End Sub
+        Later(stopper)
+    End Sub
+
     ''' <summary>A key pressed over the form, as its KeyDown sees it.</summary>
     Public Sub Press(ByVal form As Form, ByVal key As Keys)
         GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, {New KeyEventArgs(key)})

@@ -19,10 +19,17 @@ Public Class UsbLinkTests
                        Ui.Answering(Sub() form.Button25.PerformClick(), "OK")
                        Assert.Equal({NotConnected}, Ui.Messages)
                        Assert.True(form.Button21.Enabled)
+                       form.TabControl2.SelectedIndex = 1
+                       Ui.Answering(Sub() form.ADButton24.PerformClick(), "OK")
+                       Assert.Equal({NotConnected}, Ui.Messages)
                    Finally
                        HIDDLLInterface.PlugIn()
                    End Try
                    Assert.Equal("Plugged In", form.TextBox40.Text)
+                   ' The refused jogs left nothing marked as running.
+                   form.TabControl2.SelectedIndex = 2
+                   Ui.Answering(Sub() form.Button28.PerformClick(), "OK")
+                   Assert.Empty(Ui.Messages)
                End Sub)
     End Sub
 
