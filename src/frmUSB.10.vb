@@ -5,7 +5,7 @@ Partial Public Class frmUSB
     Dim temp2 As Object
 
     Dim okayish
-    Dim timmerout
+    Dim timerout
     Dim limitsenable = 1
 
     ''' <summary>
@@ -364,7 +364,7 @@ Partial Public Class frmUSB
 
     End Sub
 
-    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ADhomeit.Click
+    Private Sub ADhomeit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ADhomeit.Click
 
         If limitinstalled.Checked = False Then
 
@@ -675,7 +675,7 @@ Partial Public Class frmUSB
     ''' the machine.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
-        timmerout = 0
+        timerout = 0
         If keepalive.Checked = True Then
             ' Skipped while itisrunning is 1, so no keep-alive is sent during homing or a jump to
             ' zero.
@@ -699,7 +699,7 @@ Partial Public Class frmUSB
                 BufferOut(0) = 0
                 BufferOut(1) = databits
                 HIDDLLInterface.hidWriteEx(VendorID, ProductID, BufferOut(0))
-                ' Timer2 adds 1 to timmerout per tick, and the wait gives up at 10, so the timeout
+                ' Timer2 adds 1 to timerout per tick, and the wait gives up at 10, so the timeout
                 ' is ten Timer2 intervals.
                 Timer2.Enabled = True
                 okayish = 0
@@ -710,7 +710,7 @@ Partial Public Class frmUSB
                     Application.DoEvents()
 
 
-                Loop Until timmerout = 10
+                Loop Until timerout = 10
                 ' Timer1 is stopped before the modal message so no further tick starts another
                 ' check while it is open. The jump to 3 starts it again after OK.
                 Timer1.Enabled = False
@@ -743,14 +743,14 @@ Partial Public Class frmUSB
                 bit7value = "0"
 
                 ' Reset so the second wait gets its own ten ticks.
-                timmerout = 0
+                timerout = 0
                 Timer2.Enabled = True
                 okayish = 0
                 Do
                     If okayish = 1 Then GoTo 2
                     Application.DoEvents()
 
-                Loop Until timmerout = 10
+                Loop Until timerout = 10
                 Timer1.Enabled = False
                 MsgBox("Sorry machine has gone to sleep. Please press the Reset Button. Or disconnect USB lead and re-connect. Then press ok")
                 GoTo 3
@@ -765,7 +765,7 @@ Partial Public Class frmUSB
     End Sub
 
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
-        timmerout = timmerout + 1
+        timerout = timerout + 1
 
     End Sub
 
@@ -814,7 +814,7 @@ Partial Public Class frmUSB
     ''' Each assignment raises TextChanged, which recomputes speedmultiplier, stepmm and
     ''' MotorConfig. The explicit MotorConfig line sets the same label.
     ''' </summary>
-    Private Sub Button22_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
+    Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
         stepsrev.Text = "1600"
         FeederStepsPerRev.Text = "1600"
         MotorConfig.Text = "Dual Stepper"

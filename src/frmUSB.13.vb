@@ -223,9 +223,9 @@ Partial Public Class frmUSB
     ''' </summary>
     Private Sub editbox(ByVal box As TextBox, ByVal notice As Control)
         box.ReadOnly = False
-        editinginrpogress = 1
+        editinginprogress = 1
         notice.Visible = True
-        Do Until editinginrpogress = 0
+        Do Until editinginprogress = 0
             Application.DoEvents()
         Loop
         notice.Visible = False
@@ -321,12 +321,12 @@ Partial Public Class frmUSB
 
     Private Sub bobbinjogrev_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles bobbinjogrev.Click
         bobbinjogrev.ReadOnly = False
-        editinginrpogress = 1
+        editinginprogress = 1
         editing.Visible = True
-        ' Waits for KeyDown to see Enter and clear editinginrpogress. DoEvents lets that key
+        ' Waits for KeyDown to see Enter and clear editinginprogress. DoEvents lets that key
         ' through. The value is saved only after editing ends.
         Do
-            If editinginrpogress = 0 Then Exit Do
+            If editinginprogress = 0 Then Exit Do
             Application.DoEvents()
         Loop
         editing.Visible = False
@@ -596,11 +596,11 @@ Partial Public Class frmUSB
         ' and similarly if the keycode lines need to be read back then its value from the combobox that gets read in not the
         ' raw number which the code comes from
 
-        If editinginrpogress = 1 Then
+        If editinginprogress = 1 Then
             ' While a field is being edited, every key stops here and only Enter ends the edit.
             ' Mapped keys do nothing during an edit.
             If e.KeyCode = Keys.Enter Then
-                editinginrpogress = 0
+                editinginprogress = 0
                 GroupBox13.Focus() ' this has to go to pickup to get rid of the green
                 ADGroupBox13.Focus()
             End If

@@ -2,7 +2,7 @@ Partial Public Class frmUSB
     Inherits System.Windows.Forms.Form
 
     Dim pauseit
-    Dim editinginrpogress
+    Dim editinginprogress
     Dim tempstep
     Dim adtempstep
     Dim bufferdegree
@@ -13,7 +13,7 @@ Partial Public Class frmUSB
     Dim counterwind
     Dim DCcount
     Dim windings
-    Dim puaseforthis
+    Dim pauseforthis
     Dim layerpauserunning
     Dim direction
     Dim onlycommanddone
@@ -149,7 +149,7 @@ jump1:
         Dim cunter As String
         Dim ctre
         Dim linecount = 0
-        puaseforthis = 0
+        pauseforthis = 0
         steptype = 1
         counterwind = 0
         stepup1 = 1
@@ -326,9 +326,9 @@ jump1:
 
             If Val(Microsoft.VisualBasic.Mid(thing, 38, 1)) = "1" Then
 
-                puaseforthis = 1
+                pauseforthis = 1
             Else
-                puaseforthis = 0
+                pauseforthis = 0
             End If
             ' Column 42 speed times speedmultiplier, e.g. 0150 with a multiplier of 2 gives
             ' 300.
@@ -437,7 +437,7 @@ nextlayer:
 stopping:
             ' The wait lasts only while pauseit is 1; if pausethething2 leaves it at 0 the
             ' loop ends on the first pass. ADButton19 is enabled only during this wait.
-            If puaseforthis = 1 Then
+            If pauseforthis = 1 Then
                 layerpauserunning = 1
                 layerpausecheck = 1
                 pausethething2()
@@ -452,7 +452,7 @@ stopping:
                 Loop
                 ADButton19.Enabled = False
                 layerpausecheck = 0
-                puaseforthis = 0
+                pauseforthis = 0
                 layerpauserunning = 0
                 ' Stopping during a layer pause ends the run and skips the return to zero.
                 If stopit = 1 Then
@@ -549,12 +549,12 @@ finish:
     End Sub
     Private Sub GBBobbinHeight_click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GBBobbinHeight.Click
         GBBobbinHeight.ReadOnly = False
-        editinginrpogress = 1
+        editinginprogress = 1
         editing.Visible = True
-        ' This handler does not return until editinginrpogress is set back to 0 outside this
+        ' This handler does not return until editinginprogress is set back to 0 outside this
         ' loop. Only then does the box go read-only and calcbobbinwire run.
         Do
-            If editinginrpogress = 0 Then
+            If editinginprogress = 0 Then
                 Exit Do
             End If
 

@@ -617,14 +617,14 @@ calcagain:
         End IF
     End Sub
     ''' <summary>
-    ''' Unlocks the jog distance and blocks here, pumping events, until editinginrpogress is cleared
+    ''' Unlocks the jog distance and blocks here, pumping events, until editinginprogress is cleared
     ''' elsewhere. The box is then locked again and the value saved.
     ''' </summary>
     Private Sub ADTextBox39_click (ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ADTextBox39.Click
         ADTextBox39.ReadOnly =False
-        editinginrpogress =1
+        editinginprogress =1
         editing2.visible = True
-        DO UNTIL editinginrpogress=0
+        DO UNTIL editinginprogress=0
             Application.DoEvents ()
         LOOP
         editing2.visible = False

@@ -8,12 +8,12 @@ Partial Public Class frmUSB
     Private Sub ADramppause_click(sender As Object, e As System.EventArgs) Handles ADramppause.Click
         ' Editable only while the wait loop below runs.
         ADramppause.ReadOnly = False
-        editinginrpogress = 1
+        editinginprogress = 1
         editing2.Visible = True
         ' Stays in this handler, pumping window messages so typing and other clicks still run,
-        ' until other code sets editinginrpogress back to 0; only then is the notice hidden and
+        ' until other code sets editinginprogress back to 0; only then is the notice hidden and
         ' the box locked again.
-        Do Until editinginrpogress = 0
+        Do Until editinginprogress = 0
             Application.DoEvents()
         Loop
         editing2.Visible = False
