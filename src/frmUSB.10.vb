@@ -24,19 +24,19 @@ Partial Public Class frmUSB
 
         temp1 = Val(ASADwiresize2.Text)
         temp2 = FormatNumber(temp1, 6, TriState.True, TriState.UseDefault, TriState.UseDefault)
-        Dim temp9
+        Dim fraction
         ' Wire size becomes three whole digits plus four decimals. Example: "1.25" has whole part
         ' 1, giving "001", and fraction 0.25, giving "0.2500" and then ".2500", so the field is
         ' WS001.2500.
         Dim wiresizevalue = Val(ASADwiresize2.Text)
         Dim wholepart = Math.Truncate(wiresizevalue)
-        temp9 = wiresizevalue - wholepart
+        fraction = wiresizevalue - wholepart
         temptext.Text = wholepart
         If Len(temptext.Text) > 3 Then ASADwiresize2.Text = Mid(temptext.Text, 1, 3)
         If Len(temptext.Text) = 3 Then ASADwiresize2.Text = temptext.Text
         If Len(temptext.Text) = 2 Then ASADwiresize2.Text = "0" & temptext.Text
         If Len(temptext.Text) = 1 Then ASADwiresize2.Text = "00" & temptext.Text
-        temptext.Text = Format(temp9, "0.0000")
+        temptext.Text = Format(fraction, "0.0000")
         ASADwiresize2.Text = ASADwiresize2.Text & Mid(temptext.Text, 2, 5)
         ScriptWindow.Text = ScriptWindow.Text & "WS" & ASADwiresize2.Text & "-"
 
@@ -161,24 +161,24 @@ Partial Public Class frmUSB
         Dim lines As Integer = 0
         Dim turns As Double = 0
         Dim travel As Double = 0
-        For Each thing As String In ScriptWindow.Lines
-            If thing = "" Then Continue For
+        For Each scriptline As String In ScriptWindow.Lines
+            If scriptline = "" Then Continue For
             lines = lines + 1
-            Dim wire As Double = Val(Mid(thing, 10, 8))
-            Dim A As Double = Val(Mid(thing, 21, 6))
-            If Mid(thing, 2, 1) = "1" Then
+            Dim wire As Double = Val(Mid(scriptline, 10, 8))
+            Dim amount As Double = Val(Mid(scriptline, 21, 6))
+            If Mid(scriptline, 2, 1) = "1" Then
                 ' With no turns the line moves the feeder alone, by one wire movement.
-                If A = 0 Then travel = travel + wire Else travel = travel + wire * A
-                turns = turns + A
-                report = report & "Line " & lines & ": " & A & " full turns, wire movement " & wire & " mm a turn"
+                If amount = 0 Then travel = travel + wire Else travel = travel + wire * amount
+                turns = turns + amount
+                report = report & "Line " & lines & ": " & amount & " full turns, wire movement " & wire & " mm a turn"
             Else
                 travel = travel + wire
-                turns = turns + A / 360
-                report = report & "Line " & lines & ": " & A & " degrees (" & Format(A / 360, "0.000") & " of a turn), wire movement " & wire & " mm"
+                turns = turns + amount / 360
+                report = report & "Line " & lines & ": " & amount & " degrees (" & Format(amount / 360, "0.000") & " of a turn), wire movement " & wire & " mm"
             End If
-            report = report & ", bobbin " & IIf(Val(Mid(thing, 30, 1)) = 1, "forward", "reverse") & ", wire " & IIf(Val(Mid(thing, 34, 1)) = 1, "right", "left") & _
-                ", end pause " & IIf(Val(Mid(thing, 38, 1)) = 1, "yes", "no") & ", speed " & Val(Mid(thing, 42, 4)) & " RPM" & _
-                ", start ramp " & IIf(Val(Mid(thing, 6, 1)) = 1, "yes", "no") & ", finish ramp " & IIf(Val(Mid(thing, 49, 1)) = 1, "yes", "no") & vbCrLf
+            report = report & ", bobbin " & IIf(Val(Mid(scriptline, 30, 1)) = 1, "forward", "reverse") & ", wire " & IIf(Val(Mid(scriptline, 34, 1)) = 1, "right", "left") & _
+                ", end pause " & IIf(Val(Mid(scriptline, 38, 1)) = 1, "yes", "no") & ", speed " & Val(Mid(scriptline, 42, 4)) & " RPM" & _
+                ", start ramp " & IIf(Val(Mid(scriptline, 6, 1)) = 1, "yes", "no") & ", finish ramp " & IIf(Val(Mid(scriptline, 49, 1)) = 1, "yes", "no") & vbCrLf
         Next
         report = report & vbCrLf & "Total: " & lines & " lines, " & Format(turns, "0.000") & " turns, feeder travel " & Format(travel, "0.0000") & " mm"
         analyseit.TextBox1.Text = report

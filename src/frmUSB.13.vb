@@ -297,13 +297,13 @@ Partial Public Class frmUSB
         ' Convert AWG to MM
         ' D = 0.127mm x (92)(36-AWG) / 39)
 
-        Dim vb As Double
+        Dim awg As Double
         Dim wiresize As Double
-        vb = Val(awgin.Text)
+        awg = Val(awgin.Text)
         ' AWG to diameter: D = 0.127 * 92^((36 - AWG) / 39). For example, AWG 36 gives 0.1270 and
         ' AWG 42 gives about 0.0633. Val reads an empty or non-numeric box as 0, which is AWG 0
         ' and about 8.2514 mm.
-        wiresize = 0.127 * (92 ^ ((36 - vb) / 39))
+        wiresize = 0.127 * (92 ^ ((36 - awg) / 39))
         Bwire.Text = Format(wiresize, "0.0000")
         calcbobbinwire()
 
@@ -659,13 +659,13 @@ Partial Public Class frmUSB
 
         Else ' use the keymapping
 
-            Dim mres As Integer
+            Dim mappedkey As Integer
 
-            mres = ReverseKeyMap.SelectedIndex
+            mappedkey = ReverseKeyMap.SelectedIndex
             ' GetAsyncKeyState is non-zero when the key is down now or was pressed since the last
             ' call. Several mapped keys can fire in one KeyDown, handled in this order: Reverse,
             ' Forward, Home, Pause, Stop, Start, Left, Right.
-            If GetAsyncKeyState(mres) <> 0 Then
+            If GetAsyncKeyState(mappedkey) <> 0 Then
                 e.SuppressKeyPress = True
                 ' Jogs only fire on tab 0. The other actions use the matching AD button on tab 1.
                 If TabControl2.SelectedIndex = 0 Then
@@ -675,8 +675,8 @@ Partial Public Class frmUSB
                 End If
             End If
 
-            mres = ForwardKeyMap.SelectedIndex
-            If GetAsyncKeyState(mres) <> 0 Then
+            mappedkey = ForwardKeyMap.SelectedIndex
+            If GetAsyncKeyState(mappedkey) <> 0 Then
                 e.SuppressKeyPress = True
                 If TabControl2.SelectedIndex = 0 Then
                     forwardbobbinjog.PerformClick()
@@ -684,8 +684,8 @@ Partial Public Class frmUSB
             End If
 
 
-            mres = HomeKeyMap.SelectedIndex
-            If GetAsyncKeyState(mres) <> 0 Then
+            mappedkey = HomeKeyMap.SelectedIndex
+            If GetAsyncKeyState(mappedkey) <> 0 Then
                 e.SuppressKeyPress = True
                 If TabControl2.SelectedIndex = 0 Then
                     homeit.PerformClick()
@@ -696,8 +696,8 @@ Partial Public Class frmUSB
             End If
 
 
-            mres = PauseKeyMap.SelectedIndex
-            If GetAsyncKeyState(mres) <> 0 Then
+            mappedkey = PauseKeyMap.SelectedIndex
+            If GetAsyncKeyState(mappedkey) <> 0 Then
                 e.SuppressKeyPress = True
                 If TabControl2.SelectedIndex = 0 Then
                     Button19.PerformClick() ' pause button
@@ -707,8 +707,8 @@ Partial Public Class frmUSB
                 End If
             End If
 
-            mres = StopKeyMap.SelectedIndex
-            If GetAsyncKeyState(mres) <> 0 Then
+            mappedkey = StopKeyMap.SelectedIndex
+            If GetAsyncKeyState(mappedkey) <> 0 Then
                 e.SuppressKeyPress = True
                 If TabControl2.SelectedIndex = 0 Then
                     Button12.PerformClick() ' stop button
@@ -718,8 +718,8 @@ Partial Public Class frmUSB
                 End If
             End If
 
-            mres = StartKeyMap.SelectedIndex
-            If GetAsyncKeyState(mres) <> 0 Then
+            mappedkey = StartKeyMap.SelectedIndex
+            If GetAsyncKeyState(mappedkey) <> 0 Then
                 e.SuppressKeyPress = True
                 If TabControl2.SelectedIndex = 0 Then
                     Button21.PerformClick() ' start button
@@ -729,8 +729,8 @@ Partial Public Class frmUSB
                 End If
             End If
 
-            mres = LeftKeyMap.SelectedIndex
-            If GetAsyncKeyState(mres) <> 0 Then
+            mappedkey = LeftKeyMap.SelectedIndex
+            If GetAsyncKeyState(mappedkey) <> 0 Then
                 e.SuppressKeyPress = True
                 If TabControl2.SelectedIndex = 0 Then
                     Button24.PerformClick() ' left button
@@ -740,8 +740,8 @@ Partial Public Class frmUSB
                 End If
             End If
 
-            mres = RightKeyMap.SelectedIndex
-            If GetAsyncKeyState(mres) <> 0 Then
+            mappedkey = RightKeyMap.SelectedIndex
+            If GetAsyncKeyState(mappedkey) <> 0 Then
                 e.SuppressKeyPress = True
                 If TabControl2.SelectedIndex = 0 Then
                     Button25.PerformClick() ' right button

@@ -32,7 +32,7 @@ Partial Public Class frmUSB
         'AND FOR Y AS MASTER, X AS SLAVE
         'THEN DISPLAY THE SLOWEST AS THE SPEED CHOSEN
         Dim holdit, count, decipoint
-        Dim calcy
+        Dim pulseratio
         'First calculate the speeds
         count = 0
         datacalc.Text = bit7value + bit6value + bit5value + bit4value + bit3value + bit2value + bit1value + bit0value
@@ -111,8 +111,8 @@ Partial Public Class frmUSB
         'NOV 12/06
         If Val(xpulses.Text) > Val(ypulses.Text) Then
             X_Speed.Text = Val(basespeed.Text)
-            calcy = Val(xpulses.Text) / Val(ypulses.Text)
-            Y_speed.Text = Val(X_Speed.Text) / calcy
+            pulseratio = Val(xpulses.Text) / Val(ypulses.Text)
+            Y_speed.Text = Val(X_Speed.Text) / pulseratio
             ' Tab 1 divides by increments; any other tab value uses ADincrements.
             If whattab = 1 Then
                 XssFreq.Text = Val(X_Speed.Text) / Val(increments.Text)
@@ -123,8 +123,8 @@ Partial Public Class frmUSB
             End If
         ElseIf Val(ypulses.Text) > Val(xpulses.Text) Then
             Y_speed.Text = Val(basespeed.Text)
-            calcy = Val(ypulses.Text) / Val(xpulses.Text)
-            X_Speed.Text = Val(Y_speed.Text) / calcy
+            pulseratio = Val(ypulses.Text) / Val(xpulses.Text)
+            X_Speed.Text = Val(Y_speed.Text) / pulseratio
             If whattab = 1 Then
                 XssFreq.Text = Val(X_Speed.Text) / Val(increments.Text)
                 YssFreq.Text = Val(Y_speed.Text) / Val(increments.Text)

@@ -112,60 +112,60 @@ Partial Public Class frmUSB
     Private Sub drop1()
         If pickup = 1 Then
             If regcount > 0 Then
-                Dim mymodel1 As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "notes", Nothing)
-                notes.Text = mymodel1
-                mymodel1 = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "WireSize", Nothing)
-                Bwire.Text = mymodel1
-                mymodel1 = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "ACWireSize", Nothing)
-                calculatedwiresize.Text = mymodel1
-                mymodel1 = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "Winds", Nothing)
-                GBTotalWinds.Text = mymodel1
-                mymodel1 = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "Bobbinheight", Nothing)
-                GBBobbinHeight.Text = mymodel1
-                mymodel1 = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "ramppause", Nothing)
-                ramppause.Text = mymodel1
-                mymodel1 = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "steps", Nothing)
-                increments.Text = mymodel1
-                mymodel1 = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "BobbinDirection", Nothing)
+                Dim tempreg As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "notes", Nothing)
+                notes.Text = tempreg
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "WireSize", Nothing)
+                Bwire.Text = tempreg
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "ACWireSize", Nothing)
+                calculatedwiresize.Text = tempreg
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "Winds", Nothing)
+                GBTotalWinds.Text = tempreg
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "Bobbinheight", Nothing)
+                GBBobbinHeight.Text = tempreg
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "ramppause", Nothing)
+                ramppause.Text = tempreg
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "steps", Nothing)
+                increments.Text = tempreg
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "BobbinDirection", Nothing)
                 ' A stored 0 selects CCW. Any other stored value selects CW.
-                If mymodel1 = 0 Then
+                If tempreg = 0 Then
                     DIRCCW.Checked = True
                 Else
                     DIRCW.Checked = True
                 End If
-                mymodel1 = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "WireDirection", Nothing)
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "WireDirection", Nothing)
                 ' Only a stored 1 selects WireRight. Anything else, including a missing value,
                 ' selects the other radio button.
-                If mymodel1 = 1 Then
+                If tempreg = 1 Then
                     WireRight.Checked = True
                 Else
                     RadioButton5.Checked = True
                 End If
-                mymodel1 = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "Speed", Nothing)
-                SpeedGB.Text = mymodel1
-                mymodel1 = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "Homing", Nothing)
-                If mymodel1 = 1 Then
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "Speed", Nothing)
+                SpeedGB.Text = tempreg
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "Homing", Nothing)
+                If tempreg = 1 Then
                     UseHoming.Checked = True
                 Else
                     UseHoming.Checked = False
                 End If
 
-                mymodel1 = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "RampEachLayer", Nothing)
-                If mymodel1 = 1 Then
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "RampEachLayer", Nothing)
+                If tempreg = 1 Then
                     rampeachlayer.Checked = True
                 Else
                     rampeachlayer.Checked = False
                 End If
 
-                mymodel1 = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "PauseEachLayer", Nothing)
-                If mymodel1 = 1 Then
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "PauseEachLayer", Nothing)
+                If tempreg = 1 Then
                     pauseatendofeachlayer.Checked = True
                 Else
                     pauseatendofeachlayer.Checked = False
                 End If
 
-                mymodel1 = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "HomeOffset", Nothing)
-                OffsetMM.Text = mymodel1
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic\" & ComboBox1.SelectedItem, "HomeOffset", Nothing)
+                OffsetMM.Text = tempreg
                 If pickup = 1 Then
                     ptype.Text = ComboBox1.SelectedItem
                 End If
@@ -248,8 +248,8 @@ Partial Public Class frmUSB
             ' When showmanual is not 1, the Manualwinding form is shown. This handler keeps
             ' pumping messages until mannotice, a public field, is set to 1 from outside, and it
             ' never times out.
-            Dim mymodel1 As Object = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic", "showmanual", Nothing)
-            If mymodel1 = 1 Then
+            Dim showmanual As Object = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic", "showmanual", Nothing)
+            If showmanual = 1 Then
                 Manualwinding.CheckBox1.Checked = True
             Else
                 Manualwinding.CheckBox1.Checked = False

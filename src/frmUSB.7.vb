@@ -32,11 +32,11 @@ Partial Public Class frmUSB
         analyseit.Close()
         layerpausecheck = 0
         If ADmsover.Checked = True Then 'Manual mode
-            Dim showitnow2
+            Dim showmanual
             ' A registry value of 1 for showmanual skips the manual-mode notice. Any other
             ' value shows it and waits.
-            showitnow2 = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic", "showmanual", Nothing)
-            If showitnow2 = 1 Then
+            showmanual = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic", "showmanual", Nothing)
+            If showmanual = 1 Then
                 Manualwinding.CheckBox1.Checked = True
             Else
                 Manualwinding.CheckBox1.Checked = False
@@ -144,10 +144,10 @@ jump1:
         pulseresultback.Text = 0
         TextBox7.Text = 0
         TextBox8.Text = 0
-        Dim A
-        Dim thing
-        Dim cunter As String
-        Dim ctre
+        Dim revs
+        Dim scriptline
+        Dim linesinscript As String
+        Dim lineindex
         Dim linecount = 0
         pauseforthis = 0
         steptype = 1
@@ -185,32 +185,32 @@ jump1:
             GoTo jump
         End If
         ScriptWindow.Focus()
-        cunter = ScriptWindow.Lines.Length
+        linesinscript = ScriptWindow.Lines.Length
         If ADzerowindingsonstart.Checked = True Then
             ADwindingsscript.Text = "00000.000"
         End If
         If ADzerofeederonstart.Checked = True Then
             ADFpos.Text = "000.0000"
         End If
-        ' cunter holds the line count as a string and is converted for the bound. The next
+        ' linesinscript holds the line count as a string and is converted for the bound. The next
         ' line is not read until the current one completes, stops or finishes its pause.
-        For ctre = 0 To Val(cunter - 1)
-            thing = ScriptWindow.Lines(ctre)
+        For lineindex = 0 To Val(linesinscript - 1)
+            scriptline = ScriptWindow.Lines(lineindex)
 
             ScriptWindow.HideSelection = False
             ScriptWindow.SelectionLength = Len(Mid(ScriptWindow.SelectedText, 1, 49))
             ' linecount advances once per pass, including empty lines, so it stays equal to
-            ' ctre and the highlight follows the line being run.
+            ' lineindex and the highlight follows the line being run.
             ScriptWindow.Select(ScriptWindow.GetFirstCharIndexFromLine(linecount), 49) '49 is size of layer/line
             ' An empty line sends nothing, does not advance ADLabel8 and cannot pause. The
             ' script carries on with the next line.
-            If thing = "" Then
+            If scriptline = "" Then
                 GoTo stopping
             End If
             ADLabel8.Text = Format(Val(ADLabel8.Text) + 1, "000000")
             ' Flags are single columns. Val gives 0 for a blank or non-digit, so anything but
             ' 1 counts as off.
-            If Val(Microsoft.VisualBasic.Mid(thing, 6, 1)) = "1" Then
+            If Val(Microsoft.VisualBasic.Mid(scriptline, 6, 1)) = "1" Then
                 bit5value = "1"
             Else
                 bit5value = "0"
@@ -218,9 +218,9 @@ jump1:
 
             ' Column 2 picks whole revolutions (1) or a partial turn given in degrees
             ' (anything else).
-            If Microsoft.VisualBasic.Mid(thing, 2, 1) = "1" Then
+            If Microsoft.VisualBasic.Mid(scriptline, 2, 1) = "1" Then
                 fullrev = 1
-                tempwirecalc = Val(Microsoft.VisualBasic.Mid(thing, 10, 8)) 'calculates rev for wire movement
+                tempwirecalc = Val(Microsoft.VisualBasic.Mid(scriptline, 10, 8)) 'calculates rev for wire movement
                 If tempwirecalc > 0 Then
                     ' Wire movement for the line divided by stepmm, e.g. 0.5 with stepmm 0.01
                     ' gives 50.
@@ -228,64 +228,64 @@ jump1:
                 Else
                     xpulses.Text = "0"
                 End If
-                A = Val(Microsoft.VisualBasic.Mid(thing, 21, 6)) 'calculates revs for total rev calculation as well as windings
+                revs = Val(Microsoft.VisualBasic.Mid(scriptline, 21, 6)) 'calculates revs for total rev calculation as well as windings
                 If ADzerowindingsonstart.Checked = True Then 'checks for "zeroing windings"
 
                 Else
                     ' totalwindings is only set when zeroing is off. When it is on, the
                     ' end-of-line check uses countercalc instead.
-                    totalwindings = Val(ADwindingsscript.Text) + A 'this will be for total if zeroing windings is off
+                    totalwindings = Val(ADwindingsscript.Text) + revs 'this will be for total if zeroing windings is off
                 End If
 
-                counterwind = counterwind + A
-                counterwind3(ctre) = counterwind
-                If A > 0 Then
+                counterwind = counterwind + revs
+                counterwind3(lineindex) = counterwind
+                If revs > 0 Then
                     If xpulses.Text > 0 Then
                         ' Feeder pulses scale with the revolutions: 50 per revolution over 10
                         ' revolutions gives 500. Spindle pulses are revolutions times
                         ' stepsrev, e.g. 10 × 200 = 2000.
-                        xpulses.Text = xpulses.Text * A
+                        xpulses.Text = xpulses.Text * revs
                     End If
-                    ypulses.Text = A * Val(stepsrev.Text)
+                    ypulses.Text = revs * Val(stepsrev.Text)
 
                 Else
                     ' With zero revolutions the spindle gets no pulses and xpulses stays at
                     ' one movement, so the line is a feeder-only move.
                     ypulses.Text = "0"
                 End If
-                windings = A
-                countercalc = countercalc + A
+                windings = revs
+                countercalc = countercalc + revs
             Else
                 fullrev = 0
-                tempwirecalc = Val(Microsoft.VisualBasic.Mid(thing, 10, 8))
+                tempwirecalc = Val(Microsoft.VisualBasic.Mid(scriptline, 10, 8))
                 If tempwirecalc > 0 Then
                     xpulses.Text = tempwirecalc / Val(stepmm.Text)
                 Else
                     xpulses.Text = "0"
                 End If
 
-                A = Val(Microsoft.VisualBasic.Mid(thing, 21, 6)) 'calculates revs for total rev calculation as well as windings
+                revs = Val(Microsoft.VisualBasic.Mid(scriptline, 21, 6)) 'calculates revs for total rev calculation as well as windings
                 ' Degrees to revolutions: a field of 90 gives 360/90 = 4, then 1/4 = 0.25
                 ' revolutions. A field of 0 gives 360/0 = infinity and 1/infinity = 0, so the
                 ' spindle gets no pulses.
-                A = 360 / A 'gives degrees/full rev
-                A = 1 / A ' gives qty of full revs in a degree
-                bufferdegree = A
+                revs = 360 / revs 'gives degrees/full rev
+                revs = 1 / revs ' gives qty of full revs in a degree
+                bufferdegree = revs
                 ' Partial turns add to the same counters as full revolutions, so countercalc
                 ' mixes both.
-                counterwind = counterwind + A
-                counterwind3(ctre) = counterwind
-                If A > 0 Then
-                    ypulses.Text = A * Val(stepsrev.Text)
+                counterwind = counterwind + revs
+                counterwind3(lineindex) = counterwind
+                If revs > 0 Then
+                    ypulses.Text = revs * Val(stepsrev.Text)
                 Else
                     ypulses.Text = "0"
                 End If
-                windings = A
-                countercalc = countercalc + A
+                windings = revs
+                countercalc = countercalc + revs
             End If
             ' The bobbin direction bit flips when Reversebobbin is checked. bit2value is
             ' always 0.
-            If Val(Microsoft.VisualBasic.Mid(thing, 30, 1)) = "1" Then
+            If Val(Microsoft.VisualBasic.Mid(scriptline, 30, 1)) = "1" Then
                 If Reversebobbin.Checked = True Then
                     bit1value = "0"
                 Else
@@ -306,7 +306,7 @@ jump1:
             ' Column 34 set gives bit0value 0 unless ReverseFeeder is checked. direction is
             ' reassigned in both branches here, so after this block it follows the feeder
             ' column only.
-            If Val(Microsoft.VisualBasic.Mid(thing, 34, 1)) = "1" Then
+            If Val(Microsoft.VisualBasic.Mid(scriptline, 34, 1)) = "1" Then
                 If ReverseFeeder.Checked = True Then
                     bit0value = "1"
                 Else
@@ -324,7 +324,7 @@ jump1:
                 direction = 1
             End If
 
-            If Val(Microsoft.VisualBasic.Mid(thing, 38, 1)) = "1" Then
+            If Val(Microsoft.VisualBasic.Mid(scriptline, 38, 1)) = "1" Then
 
                 pauseforthis = 1
             Else
@@ -332,8 +332,8 @@ jump1:
             End If
             ' Column 42 speed times speedmultiplier, e.g. 0150 with a multiplier of 2 gives
             ' 300.
-            basespeed.Text = Val(Microsoft.VisualBasic.Mid(thing, 42, 4)) * Val(speedmultiplier.Text)
-            If Val(Microsoft.VisualBasic.Mid(thing, 49, 1)) = "1" Then
+            basespeed.Text = Val(Microsoft.VisualBasic.Mid(scriptline, 42, 4)) * Val(speedmultiplier.Text)
+            If Val(Microsoft.VisualBasic.Mid(scriptline, 49, 1)) = "1" Then
                 bit6value = "1"
             Else
                 bit6value = "0"
