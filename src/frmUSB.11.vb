@@ -387,7 +387,7 @@ Partial Public Class frmUSB
             ' The all-ones byte is written straight to the HID device, with a leading 0 byte in
             ' BufferOut(0), instead of going through sendit.
             BufferOut(0) = 0
-            BufferOut(1) = CByte(databits)
+            BufferOut(1) = databits
             HIDDLLInterface.hidWriteEx(VendorID, ProductID, BufferOut(0))
             ' Wait 500 ms between the all-ones write and the following bit7-only command.
             Call Delay(500)

@@ -27,79 +27,79 @@ Partial Public Class frmUSB
                 Dim tempreg As String
                 ' Each value is read from the subkey named after the selected profile. Text fields
                 ' take the stored string as is.
-                tempreg = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "notes", Nothing))
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "notes", Nothing)
                 notes.Text = tempreg
 
-                tempreg = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "WireSize", Nothing))
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "WireSize", Nothing)
                 Bwire.Text = tempreg
 
-                tempreg = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "ACWireSize", Nothing))
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "ACWireSize", Nothing)
                 calculatedwiresize.Text = tempreg
 
-                tempreg = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "Winds", Nothing))
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "Winds", Nothing)
                 GBTotalWinds.Text = tempreg
 
-                tempreg = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "Bobbinheight", Nothing))
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "Bobbinheight", Nothing)
                 GBBobbinHeight.Text = tempreg
 
-                tempreg = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "BobbinWidth", Nothing))
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "BobbinWidth", Nothing)
                 width.Text = tempreg
 
-                tempreg = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "BobbinLength", Nothing))
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "BobbinLength", Nothing)
                 Blength.Text = tempreg
 
-                tempreg = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "resistance", Nothing))
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "resistance", Nothing)
                 Resistance.Text = tempreg
 
-                tempreg = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "ramppause", Nothing))
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "ramppause", Nothing)
                 ramppause.Text = tempreg
 
-                tempreg = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "steps", Nothing))
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "steps", Nothing)
                 increments.Text = tempreg
 
-                tempreg = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "BobbinDirection", Nothing))
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "BobbinDirection", Nothing)
                 ' A stored 0 means CCW; any other number means CW.
-                If CDbl(tempreg) = 0 Then
+                If tempreg = 0 Then
                     DIRCCW.Checked = True
                 Else
                     DIRCW.Checked = True
                 End If
 
-                tempreg = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "WireDirection", Nothing))
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "WireDirection", Nothing)
                 ' Only 1 selects WireRight; any other number selects RadioButton5.
-                If CDbl(tempreg) = 1 Then
+                If tempreg = 1 Then
                     WireRight.Checked = True
                 Else
                     RadioButton5.Checked = True
                 End If
 
-                tempreg = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "Speed", Nothing))
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "Speed", Nothing)
                 SpeedGB.Text = tempreg
 
-                tempreg = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "Homing", Nothing))
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "Homing", Nothing)
                 ' Homing, RampEachLayer and PauseEachLayer all treat only 1 as on.
-                If CDbl(tempreg) = 1 Then
+                If tempreg = 1 Then
                     UseHoming.Checked = True
                 Else
                     UseHoming.Checked = False
                 End If
 
 
-                tempreg = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "RampEachLayer", Nothing))
-                If CDbl(tempreg) = 1 Then
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "RampEachLayer", Nothing)
+                If tempreg = 1 Then
                     rampeachlayer.Checked = True
                 Else
                     rampeachlayer.Checked = False
                 End If
 
-                tempreg = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "PauseEachLayer", Nothing))
-                If CDbl(tempreg) = 1 Then
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "PauseEachLayer", Nothing)
+                If tempreg = 1 Then
                     pauseatendofeachlayer.Checked = True
                 Else
                     pauseatendofeachlayer.Checked = False
 
                 End If
-                tempreg = CStr(My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "HomeOffset", Nothing))
+                tempreg = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\Guitar Pickups\" & ComboBox3.SelectedItem, "HomeOffset", Nothing)
                 OffsetMM.Text = tempreg
                 If pickup = 2 Then
                     ptype.Text = ComboBox3.SelectedItem

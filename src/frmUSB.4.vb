@@ -71,7 +71,7 @@ Partial Public Class frmUSB
         TextBox6.Text = Val(TextBox6.Text) + Val(xpulses.Text)
         'LongToBytes calculates the new byte array (btByte(0-3)
         'need to read those bytes into XstepByteX variables
-        LongToBytes(CLng(Val(xpulses.Text)))
+        LongToBytes(Val(xpulses.Text))
         ' Copy the four bytes out before the next LongToBytes call refills btByte.
         XstepByte1 = btByte(0)
         XstepByte2 = btByte(1)
@@ -97,7 +97,7 @@ Partial Public Class frmUSB
             ypulses.Text = 0
         End If
         TextBox9.Text = Val(TextBox9.Text) + Val(ypulses.Text)
-        LongToBytes(CLng(Val(ypulses.Text)))
+        LongToBytes(Val(ypulses.Text))
         YstepByte1 = btByte(0)
         YstepByte2 = btByte(1)
         YstepByte3 = btByte(2)
@@ -162,12 +162,12 @@ Partial Public Class frmUSB
             yddscalc.Text = Val(yddscalc.Text) / 65536
             yddscalc.Text = Int(Val(yddscalc.Text))
             xddscalc.Text = Int(Val(xddscalc.Text))
-            LongToBytes(CLng(Val(xddscalc.Text)))
+            LongToBytes(Val(xddscalc.Text))
             XFreqByte1 = btByte(0)
             XFreqByte2 = btByte(1)
             XFreqByte3 = btByte(2)
             XFreqByte4 = btByte(3)
-            LongToBytes(CLng(Val(yddscalc.Text)))
+            LongToBytes(Val(yddscalc.Text))
             YFreqByte1 = btByte(0)
             YFreqByte2 = btByte(1)
             YFreqByte3 = btByte(2)
