@@ -2,7 +2,6 @@ Partial Public Class frmUSB
     Inherits System.Windows.Forms.Form
 
     Dim temp1 As Object
-    Dim temp2 As Object
 
     Dim okayish
     Dim timerout
@@ -14,7 +13,6 @@ Partial Public Class frmUSB
     ''' into the line.
     ''' </summary>
     Private Sub Button7_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
-        temp2 = 0
         ScriptWindow.Text = ScriptWindow.Text & "G2" & "-"
         If ASADstartrampT.Checked = True Then
             ScriptWindow.Text = ScriptWindow.Text & "SR1" & "-"
@@ -22,8 +20,6 @@ Partial Public Class frmUSB
             ScriptWindow.Text = ScriptWindow.Text & "SR0" & "-"
         End If
 
-        temp1 = Val(ASADwiresize2.Text)
-        temp2 = FormatNumber(temp1, 6, TriState.True, TriState.UseDefault, TriState.UseDefault)
         Dim fraction
         ' Wire size becomes three whole digits plus four decimals. Example: "1.25" has whole part
         ' 1, giving "001", and fraction 0.25, giving "0.2500" and then ".2500", so the field is

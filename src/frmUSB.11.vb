@@ -538,7 +538,6 @@ Partial Public Class frmUSB
         ' Black saves as "-16777216", the signed ARGB value of opaque black.
         temp = Bbackdlg.Color.ToArgb.ToString
         colourF(Bbackdlg)
-        temp = Bbackdlg.Color.ToArgb.ToString
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\" & "CyvaLor\" & "CNC 200mm Coil Winder", "foreground", temp)
 
         Bbackdlg.Color = Color.Black
@@ -546,7 +545,6 @@ Partial Public Class frmUSB
         ' The border colour is applied to the tab pages themselves, not to the group boxes inside
         ' them.
         colourBo(Bbackdlg)
-        temp = Bbackdlg.Color.ToArgb.ToString
 
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\Software\" & "CyvaLor\" & "CNC 200mm Coil Winder", "border", temp)
 

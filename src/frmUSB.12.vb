@@ -149,8 +149,7 @@ Partial Public Class frmUSB
             callab.Text = "Calculated Bobbin Width"
             ' Reads from the "basic" subkey, not from the key the colours and jog speed use. If
             ' the key or value is missing, GetValue returns Nothing.
-            Dim resistancez = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic", "LastSelected", Nothing)
-            ComboBox1.SelectedItem = resistancez
+            ComboBox1.SelectedItem = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\CyvaLor\CNC 200mm Coil Winder\basic", "LastSelected", Nothing)
 
             ' Hides the pickup-only fields that the pickup branch makes visible.
             Button33.Visible = False

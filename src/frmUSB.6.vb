@@ -88,7 +88,6 @@ Partial Public Class frmUSB
     Dim regcount1 As Object
     Dim regcount2 As Object
     Dim stopit As Object
-    Dim tempyspeed As Object
     Dim databits As Object
     Dim manualmode As Object
     Dim counterGB As Object
@@ -479,8 +478,6 @@ exitme:
         fullrev = 1
         calcit()
         sendit()
-
-        tempyspeed = Val(Y_speed.Text)
 
         Do
             System.Windows.Forms.Application.DoEvents()

@@ -154,7 +154,6 @@ jump1:
         counterwind = 0
         stepup1 = 1
         DCcount = 1
-        Dim oldwiper = 0
         countercalc = 0
         Dim totalwindings = 0
         If CheckBox8.Checked = True Then
@@ -463,7 +462,6 @@ stopping:
             Application.DoEvents()
         Next
         itisrunning = 0
-        oldwiper = counterwind - 4
         DCcount = 0
         ' Return to zero runs only after every line has finished, never after a stop.
         If ADreturntozero.Checked = True Then

@@ -506,17 +506,14 @@ calcagain:
     ''' (regcount) and pickup profiles in ComboBox3 (regcount2).
     ''' </summary>
     Private Sub enreg2()
-        regcount1 = 0
         regcount1 = listsaved(ADComboBox1, "StandardScriptSettings")
     End Sub
 
     Private Sub enreg()
-        regcount = 0
         regcount = listsaved(ComboBox1, "basic")
     End Sub
 
     Private Sub enreg3()
-        regcount2 = 0
         regcount2 = listsaved(ComboBox3, "Guitar Pickups")
     End Sub
 
@@ -538,9 +535,7 @@ calcagain:
     ''' direction and the bobbin bit from the rotation, each flipped by its reverse checkbox.
     ''' </summary>
     Private Sub calculateitnow2()
-        Dim template
         whattab = 2
-        template = val(ADincrements.text)
 calcagain:
         If ADWireRight.checked = True then 
             If ReverseFeeder.Checked = True then
