@@ -1,12 +1,9 @@
 Imports System.Math
 Imports DALVOLIX.globalitems
-Imports DALVOLIX.enumerations
-#Region "Импортированные пространства имен"
-#End Region
 Partial Public Class frmUSB
     Inherits System.Windows.Forms.Form
 
-#Region "Переменные объявленные в коде формы"
+#Region "Form variables"
     '------------------------------------------------------------------'
     Dim temp
     Dim bit7value$, bit6value$, bit5value$, bit4value$
@@ -20,7 +17,7 @@ Partial Public Class frmUSB
 
 #End Region
 
-#Region "Вычислительные процедуры"
+#Region "Calculations"
     ' Just Calculate: works out the speeds and frequencies from the pulses and speed shown.
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         calcit()
