@@ -16,7 +16,7 @@ Partial Public Class frmUSB
     ''' stays in its running state afterwards.
     ''' </summary>
     Private Sub ADButton24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ADButton24.Click
-        dim ftemp, btemp
+        dim ftemp
         jogit = 1
         stopit = 0
         itisrunning = 1
@@ -95,10 +95,9 @@ Partial Public Class frmUSB
         bit7value = "0"
         ypulses.text = "0"
         windings = 0
-        btemp = val(ADTextBox39.Text)
         ' Feeder pulses are the distance divided by mm per step, rounded to whole pulses. For
         ' example 10 mm at 0.01 mm/step gives "01000".
-        xpulses.text = format(btemp / Val(stepmm.Text),"00000" )
+        xpulses.text = format(val(ADTextBox39.Text) / Val(stepmm.Text),"00000" )
         tempstep = val(ADincrements.Text)
         ' The jog command is calculated with ADincrements forced to 20. The user's value saved in
         ' tempstep is written back at nexttstep2 on every exit path, including the unplugged one.
@@ -170,7 +169,7 @@ Partial Public Class frmUSB
     ''' also leaves a paused run in its running state.
     ''' </summary>
     Private Sub ADButton25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ADButton25.Click
-        Dim ftemp, btemp
+        Dim ftemp
         jogit = 1
         homeoption = 0
         stopit = 0
@@ -242,9 +241,8 @@ Partial Public Class frmUSB
         bit6value = "0"
         bit7value = "0"
         ypulses.text = "0"
-        btemp = val(ADTextBox39.Text)
         windings = 0
-        xpulses.text = format(btemp / Val(stepmm.Text),"00000" )
+        xpulses.text = format(val(ADTextBox39.Text) / Val(stepmm.Text),"00000" )
         tempstep = val(ADincrements.Text)
         ADincrements.Text = "20"
         calcit()
